@@ -18,6 +18,7 @@ Module Modprobio
     Public numdados As Integer
     Public RendimentoETE As Double
     Public Vazao_Calc As Double
+    Public Q_Total As Double
     Public Potencia_Fornecida_ETE As Double
     Public Nome_ETE As String
     Public End_ETE As String
@@ -356,6 +357,24 @@ Module Modprobio
     Public dsProducts2 As New DataSet()
 
 #Region "Subs & Funcs"
+    ''' <summary>
+    ''' Start of the program: loads the constants and the state and municipality lists, then runs the
+    ''' main window until it closes.
+    ''' </summary>
+    Public Sub Main()
+        endereco_bd = Application.StartupPath
+        Ano_Atual = Now.Year
+        Carrega_Constantes()
+        Carrega_Constantes_Reaproveitamento()
+        Carrega_Constantes_Gas()
+        Carrega_Constantes_Eletricidade()
+        Dim Estados As New OleDb.OleDbDataAdapter("SELECT Codigo_UF, Sigla FROM Estados ORDER BY Sigla", conexao)
+        Estados.Fill(dsProducts1, "Estados")
+        Dim Municipios As New OleDb.OleDbDataAdapter("SELECT Codigo_UF, Nome_Municipio FROM Municipios ORDER BY Nome_Municipio", conexao)
+        Municipios.Fill(dsProducts2, "Municipios")
+        Application.Run(frm_Principal)
+    End Sub
+
     ''' <summary>
     ''' Loads the first row of Configuracao into the power and consumption globals. If the table is
     ''' empty the globals keep their previous values, and a Null column makes the conversion to

@@ -238,27 +238,27 @@ Public Class m_frmColeta
     End Sub
 
     Private Sub TextBox6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
-        PictureBox1.Image = Image.FromFile(endereco_bd + "\imagens\dreno vertical de gases.jpg")
+        PictureBox1.Image = Image.FromFile(endereco_bd + "/imagens/dreno vertical de gases.jpg")
     End Sub
 
     Private Sub TextBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.GotFocus
         ' Drain fields show the drain picture, and pipe fields show the pipeline picture.
-        PictureBox1.Image = Image.FromFile(endereco_bd + "\imagens\dreno vertical de gases.jpg")
+        PictureBox1.Image = Image.FromFile(endereco_bd + "/imagens/dreno vertical de gases.jpg")
     End Sub
 
     Private Sub Txtdreno_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDreno.GotFocus
-        PictureBox1.Image = Image.FromFile(endereco_bd + "\imagens\dreno vertical de gases.jpg")
+        PictureBox1.Image = Image.FromFile(endereco_bd + "/imagens/dreno vertical de gases.jpg")
     End Sub
 
     Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
-        PictureBox1.Image = Image.FromFile(endereco_bd + "\imagens\gasoduto principal enterrado.jpg")
+        PictureBox1.Image = Image.FromFile(endereco_bd + "/imagens/gasoduto principal enterrado.jpg")
     End Sub
    
     Private Sub TextBox8_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox8.GotFocus
-        PictureBox1.Image = Image.FromFile(endereco_bd + "\imagens\gasoduto principal enterrado.jpg")
+        PictureBox1.Image = Image.FromFile(endereco_bd + "/imagens/gasoduto principal enterrado.jpg")
     End Sub
     Private Sub txttubulacao_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTubulacao.GotFocus
-        PictureBox1.Image = Image.FromFile(endereco_bd + "\imagens\gasoduto principal enterrado.jpg")
+        PictureBox1.Image = Image.FromFile(endereco_bd + "/imagens/gasoduto principal enterrado.jpg")
     End Sub
 
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

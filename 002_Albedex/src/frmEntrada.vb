@@ -1,0 +1,6 @@
+''' <summary>
+''' Form of another part of the program: nothing here shows it or uses a member.
+''' </summary>
+Public Class frmEntrada
+    Inherits System.Windows.Forms.Form
+End Class
