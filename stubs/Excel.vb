@@ -26,7 +26,7 @@ Namespace Global.Excel
             End Get
             Set(ByVal v As Object)
                 sheet.Cells(Address) = v
-                Console.WriteLine(Address & vbTab & CStr(v))
+                Console.WriteLine(Address & vbTab & Convert.ToString(v))
             End Set
         End Property
     End Class
