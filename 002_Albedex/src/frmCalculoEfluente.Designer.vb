@@ -266,7 +266,7 @@
         '
         Me.GroupBox2.Location = New System.Drawing.Point(16, 70)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(860, 380)
+        Me.GroupBox2.Size = New System.Drawing.Size(760, 380)
         Me.GroupBox2.TabIndex = 7
         Me.GroupBox2.Text = "Vazão"
         Me.GroupBox2.ForeColor = System.Drawing.Color.White
@@ -292,7 +292,7 @@
         '
         Me.GroupBox3.Location = New System.Drawing.Point(16, 70)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(860, 380)
+        Me.GroupBox3.Size = New System.Drawing.Size(760, 380)
         Me.GroupBox3.TabIndex = 10
         Me.GroupBox3.Text = "Estimativa por material (m³ CH4/mês)"
         Me.GroupBox3.ForeColor = System.Drawing.Color.White
@@ -301,70 +301,70 @@
         '
         Me.Label3.Location = New System.Drawing.Point(8, 20)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(85, 18)
+        Me.Label3.Size = New System.Drawing.Size(58, 18)
         Me.Label3.TabIndex = 11
         Me.Label3.Text = "Fonte"
         Me.Label3.ForeColor = System.Drawing.Color.White
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(170, 20)
+        Me.Label4.Location = New System.Drawing.Point(125, 20)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(85, 18)
+        Me.Label4.Size = New System.Drawing.Size(58, 18)
         Me.Label4.TabIndex = 12
         Me.Label4.Text = "Quantidade"
         Me.Label4.ForeColor = System.Drawing.Color.White
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(260, 20)
+        Me.Label5.Location = New System.Drawing.Point(200, 20)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(85, 18)
+        Me.Label5.Size = New System.Drawing.Size(58, 18)
         Me.Label5.TabIndex = 13
         Me.Label5.Text = "Unidade"
         Me.Label5.ForeColor = System.Drawing.Color.White
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(330, 20)
+        Me.Label6.Location = New System.Drawing.Point(260, 20)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(85, 18)
+        Me.Label6.Size = New System.Drawing.Size(58, 18)
         Me.Label6.TabIndex = 14
         Me.Label6.Text = "Fator 1"
         Me.Label6.ForeColor = System.Drawing.Color.White
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(420, 20)
+        Me.Label7.Location = New System.Drawing.Point(335, 20)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(85, 18)
+        Me.Label7.Size = New System.Drawing.Size(58, 18)
         Me.Label7.TabIndex = 15
         Me.Label7.Text = "Fator 2"
         Me.Label7.ForeColor = System.Drawing.Color.White
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(510, 20)
+        Me.Label8.Location = New System.Drawing.Point(410, 20)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(85, 18)
+        Me.Label8.Size = New System.Drawing.Size(58, 18)
         Me.Label8.TabIndex = 16
         Me.Label8.Text = "Fator 3 (%)"
         Me.Label8.ForeColor = System.Drawing.Color.White
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(600, 20)
+        Me.Label9.Location = New System.Drawing.Point(485, 20)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(85, 18)
+        Me.Label9.Size = New System.Drawing.Size(58, 18)
         Me.Label9.TabIndex = 17
         Me.Label9.Text = "Padrão"
         Me.Label9.ForeColor = System.Drawing.Color.White
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(680, 20)
+        Me.Label10.Location = New System.Drawing.Point(555, 20)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(85, 18)
+        Me.Label10.Size = New System.Drawing.Size(58, 18)
         Me.Label10.TabIndex = 18
         Me.Label10.Text = "Carga"
         Me.Label10.ForeColor = System.Drawing.Color.White
@@ -373,61 +373,61 @@
         '
         Me.CheckBox1.Location = New System.Drawing.Point(8, 44)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox1.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox1.TabIndex = 19
         Me.CheckBox1.Text = "Fonte 1"
         Me.CheckBox1.ForeColor = System.Drawing.Color.White
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(170, 44)
+        Me.TextBox4.Location = New System.Drawing.Point(125, 44)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox4.Size = New System.Drawing.Size(68, 20)
         Me.TextBox4.TabIndex = 20
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(260, 44)
+        Me.Label16.Location = New System.Drawing.Point(200, 44)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(65, 20)
+        Me.Label16.Size = New System.Drawing.Size(55, 20)
         Me.Label16.TabIndex = 21
         Me.Label16.ForeColor = System.Drawing.Color.White
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(330, 44)
+        Me.TextBox2.Location = New System.Drawing.Point(260, 44)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(68, 20)
         Me.TextBox2.TabIndex = 22
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(420, 44)
+        Me.TextBox3.Location = New System.Drawing.Point(335, 44)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox3.Size = New System.Drawing.Size(68, 20)
         Me.TextBox3.TabIndex = 23
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(510, 44)
+        Me.TextBox5.Location = New System.Drawing.Point(410, 44)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox5.Size = New System.Drawing.Size(68, 20)
         Me.TextBox5.TabIndex = 24
         '
         'CheckBox8
         '
-        Me.CheckBox8.Location = New System.Drawing.Point(600, 44)
+        Me.CheckBox8.Location = New System.Drawing.Point(485, 44)
         Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox8.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox8.TabIndex = 25
         Me.CheckBox8.Text = "Padrão"
         Me.CheckBox8.ForeColor = System.Drawing.Color.White
         '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(680, 44)
+        Me.TextBox6.Location = New System.Drawing.Point(555, 44)
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox6.Size = New System.Drawing.Size(90, 20)
         Me.TextBox6.TabIndex = 26
         Me.TextBox6.ReadOnly = True
         '
@@ -435,61 +435,61 @@
         '
         Me.CheckBox2.Location = New System.Drawing.Point(8, 78)
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox2.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox2.TabIndex = 27
         Me.CheckBox2.Text = "Fonte 2"
         Me.CheckBox2.ForeColor = System.Drawing.Color.White
         '
         'TextBox11
         '
-        Me.TextBox11.Location = New System.Drawing.Point(170, 78)
+        Me.TextBox11.Location = New System.Drawing.Point(125, 78)
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox11.Size = New System.Drawing.Size(68, 20)
         Me.TextBox11.TabIndex = 28
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(260, 78)
+        Me.Label17.Location = New System.Drawing.Point(200, 78)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(65, 20)
+        Me.Label17.Size = New System.Drawing.Size(55, 20)
         Me.Label17.TabIndex = 29
         Me.Label17.ForeColor = System.Drawing.Color.White
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(330, 78)
+        Me.TextBox8.Location = New System.Drawing.Point(260, 78)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox8.Size = New System.Drawing.Size(68, 20)
         Me.TextBox8.TabIndex = 30
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(420, 78)
+        Me.TextBox9.Location = New System.Drawing.Point(335, 78)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox9.Size = New System.Drawing.Size(68, 20)
         Me.TextBox9.TabIndex = 31
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(510, 78)
+        Me.TextBox10.Location = New System.Drawing.Point(410, 78)
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox10.Size = New System.Drawing.Size(68, 20)
         Me.TextBox10.TabIndex = 32
         '
         'CheckBox9
         '
-        Me.CheckBox9.Location = New System.Drawing.Point(600, 78)
+        Me.CheckBox9.Location = New System.Drawing.Point(485, 78)
         Me.CheckBox9.Name = "CheckBox9"
-        Me.CheckBox9.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox9.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox9.TabIndex = 33
         Me.CheckBox9.Text = "Padrão"
         Me.CheckBox9.ForeColor = System.Drawing.Color.White
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(680, 78)
+        Me.TextBox7.Location = New System.Drawing.Point(555, 78)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox7.Size = New System.Drawing.Size(90, 20)
         Me.TextBox7.TabIndex = 34
         Me.TextBox7.ReadOnly = True
         '
@@ -497,61 +497,61 @@
         '
         Me.CheckBox3.Location = New System.Drawing.Point(8, 112)
         Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox3.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox3.TabIndex = 35
         Me.CheckBox3.Text = "Fonte 3"
         Me.CheckBox3.ForeColor = System.Drawing.Color.White
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(170, 112)
+        Me.TextBox16.Location = New System.Drawing.Point(125, 112)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox16.Size = New System.Drawing.Size(68, 20)
         Me.TextBox16.TabIndex = 36
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(260, 112)
+        Me.Label18.Location = New System.Drawing.Point(200, 112)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(65, 20)
+        Me.Label18.Size = New System.Drawing.Size(55, 20)
         Me.Label18.TabIndex = 37
         Me.Label18.ForeColor = System.Drawing.Color.White
         '
         'TextBox13
         '
-        Me.TextBox13.Location = New System.Drawing.Point(330, 112)
+        Me.TextBox13.Location = New System.Drawing.Point(260, 112)
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox13.Size = New System.Drawing.Size(68, 20)
         Me.TextBox13.TabIndex = 38
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(420, 112)
+        Me.TextBox14.Location = New System.Drawing.Point(335, 112)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox14.Size = New System.Drawing.Size(68, 20)
         Me.TextBox14.TabIndex = 39
         '
         'TextBox15
         '
-        Me.TextBox15.Location = New System.Drawing.Point(510, 112)
+        Me.TextBox15.Location = New System.Drawing.Point(410, 112)
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox15.Size = New System.Drawing.Size(68, 20)
         Me.TextBox15.TabIndex = 40
         '
         'CheckBox10
         '
-        Me.CheckBox10.Location = New System.Drawing.Point(600, 112)
+        Me.CheckBox10.Location = New System.Drawing.Point(485, 112)
         Me.CheckBox10.Name = "CheckBox10"
-        Me.CheckBox10.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox10.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox10.TabIndex = 41
         Me.CheckBox10.Text = "Padrão"
         Me.CheckBox10.ForeColor = System.Drawing.Color.White
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(680, 112)
+        Me.TextBox12.Location = New System.Drawing.Point(555, 112)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox12.Size = New System.Drawing.Size(90, 20)
         Me.TextBox12.TabIndex = 42
         Me.TextBox12.ReadOnly = True
         '
@@ -559,61 +559,61 @@
         '
         Me.CheckBox4.Location = New System.Drawing.Point(8, 146)
         Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox4.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox4.TabIndex = 43
         Me.CheckBox4.Text = "Fonte 4"
         Me.CheckBox4.ForeColor = System.Drawing.Color.White
         '
         'TextBox21
         '
-        Me.TextBox21.Location = New System.Drawing.Point(170, 146)
+        Me.TextBox21.Location = New System.Drawing.Point(125, 146)
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox21.Size = New System.Drawing.Size(68, 20)
         Me.TextBox21.TabIndex = 44
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(260, 146)
+        Me.Label19.Location = New System.Drawing.Point(200, 146)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(65, 20)
+        Me.Label19.Size = New System.Drawing.Size(55, 20)
         Me.Label19.TabIndex = 45
         Me.Label19.ForeColor = System.Drawing.Color.White
         '
         'TextBox18
         '
-        Me.TextBox18.Location = New System.Drawing.Point(330, 146)
+        Me.TextBox18.Location = New System.Drawing.Point(260, 146)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox18.Size = New System.Drawing.Size(68, 20)
         Me.TextBox18.TabIndex = 46
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(420, 146)
+        Me.TextBox19.Location = New System.Drawing.Point(335, 146)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox19.Size = New System.Drawing.Size(68, 20)
         Me.TextBox19.TabIndex = 47
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(510, 146)
+        Me.TextBox20.Location = New System.Drawing.Point(410, 146)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox20.Size = New System.Drawing.Size(68, 20)
         Me.TextBox20.TabIndex = 48
         '
         'CheckBox11
         '
-        Me.CheckBox11.Location = New System.Drawing.Point(600, 146)
+        Me.CheckBox11.Location = New System.Drawing.Point(485, 146)
         Me.CheckBox11.Name = "CheckBox11"
-        Me.CheckBox11.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox11.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox11.TabIndex = 49
         Me.CheckBox11.Text = "Padrão"
         Me.CheckBox11.ForeColor = System.Drawing.Color.White
         '
         'TextBox17
         '
-        Me.TextBox17.Location = New System.Drawing.Point(680, 146)
+        Me.TextBox17.Location = New System.Drawing.Point(555, 146)
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox17.Size = New System.Drawing.Size(90, 20)
         Me.TextBox17.TabIndex = 50
         Me.TextBox17.ReadOnly = True
         '
@@ -621,61 +621,61 @@
         '
         Me.CheckBox5.Location = New System.Drawing.Point(8, 180)
         Me.CheckBox5.Name = "CheckBox5"
-        Me.CheckBox5.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox5.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox5.TabIndex = 51
         Me.CheckBox5.Text = "Fonte 5"
         Me.CheckBox5.ForeColor = System.Drawing.Color.White
         '
         'TextBox26
         '
-        Me.TextBox26.Location = New System.Drawing.Point(170, 180)
+        Me.TextBox26.Location = New System.Drawing.Point(125, 180)
         Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox26.Size = New System.Drawing.Size(68, 20)
         Me.TextBox26.TabIndex = 52
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(260, 180)
+        Me.Label20.Location = New System.Drawing.Point(200, 180)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(65, 20)
+        Me.Label20.Size = New System.Drawing.Size(55, 20)
         Me.Label20.TabIndex = 53
         Me.Label20.ForeColor = System.Drawing.Color.White
         '
         'TextBox23
         '
-        Me.TextBox23.Location = New System.Drawing.Point(330, 180)
+        Me.TextBox23.Location = New System.Drawing.Point(260, 180)
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox23.Size = New System.Drawing.Size(68, 20)
         Me.TextBox23.TabIndex = 54
         '
         'TextBox24
         '
-        Me.TextBox24.Location = New System.Drawing.Point(420, 180)
+        Me.TextBox24.Location = New System.Drawing.Point(335, 180)
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox24.Size = New System.Drawing.Size(68, 20)
         Me.TextBox24.TabIndex = 55
         '
         'TextBox25
         '
-        Me.TextBox25.Location = New System.Drawing.Point(510, 180)
+        Me.TextBox25.Location = New System.Drawing.Point(410, 180)
         Me.TextBox25.Name = "TextBox25"
-        Me.TextBox25.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox25.Size = New System.Drawing.Size(68, 20)
         Me.TextBox25.TabIndex = 56
         '
         'CheckBox14
         '
-        Me.CheckBox14.Location = New System.Drawing.Point(600, 180)
+        Me.CheckBox14.Location = New System.Drawing.Point(485, 180)
         Me.CheckBox14.Name = "CheckBox14"
-        Me.CheckBox14.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox14.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox14.TabIndex = 57
         Me.CheckBox14.Text = "Padrão"
         Me.CheckBox14.ForeColor = System.Drawing.Color.White
         '
         'TextBox22
         '
-        Me.TextBox22.Location = New System.Drawing.Point(680, 180)
+        Me.TextBox22.Location = New System.Drawing.Point(555, 180)
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox22.Size = New System.Drawing.Size(90, 20)
         Me.TextBox22.TabIndex = 58
         Me.TextBox22.ReadOnly = True
         '
@@ -683,61 +683,61 @@
         '
         Me.CheckBox6.Location = New System.Drawing.Point(8, 214)
         Me.CheckBox6.Name = "CheckBox6"
-        Me.CheckBox6.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox6.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox6.TabIndex = 59
         Me.CheckBox6.Text = "Fonte 6"
         Me.CheckBox6.ForeColor = System.Drawing.Color.White
         '
         'TextBox31
         '
-        Me.TextBox31.Location = New System.Drawing.Point(170, 214)
+        Me.TextBox31.Location = New System.Drawing.Point(125, 214)
         Me.TextBox31.Name = "TextBox31"
-        Me.TextBox31.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox31.Size = New System.Drawing.Size(68, 20)
         Me.TextBox31.TabIndex = 60
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(260, 214)
+        Me.Label21.Location = New System.Drawing.Point(200, 214)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(65, 20)
+        Me.Label21.Size = New System.Drawing.Size(55, 20)
         Me.Label21.TabIndex = 61
         Me.Label21.ForeColor = System.Drawing.Color.White
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(330, 214)
+        Me.TextBox28.Location = New System.Drawing.Point(260, 214)
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox28.Size = New System.Drawing.Size(68, 20)
         Me.TextBox28.TabIndex = 62
         '
         'TextBox29
         '
-        Me.TextBox29.Location = New System.Drawing.Point(420, 214)
+        Me.TextBox29.Location = New System.Drawing.Point(335, 214)
         Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox29.Size = New System.Drawing.Size(68, 20)
         Me.TextBox29.TabIndex = 63
         '
         'TextBox30
         '
-        Me.TextBox30.Location = New System.Drawing.Point(510, 214)
+        Me.TextBox30.Location = New System.Drawing.Point(410, 214)
         Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox30.Size = New System.Drawing.Size(68, 20)
         Me.TextBox30.TabIndex = 64
         '
         'CheckBox12
         '
-        Me.CheckBox12.Location = New System.Drawing.Point(600, 214)
+        Me.CheckBox12.Location = New System.Drawing.Point(485, 214)
         Me.CheckBox12.Name = "CheckBox12"
-        Me.CheckBox12.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox12.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox12.TabIndex = 65
         Me.CheckBox12.Text = "Padrão"
         Me.CheckBox12.ForeColor = System.Drawing.Color.White
         '
         'TextBox27
         '
-        Me.TextBox27.Location = New System.Drawing.Point(680, 214)
+        Me.TextBox27.Location = New System.Drawing.Point(555, 214)
         Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox27.Size = New System.Drawing.Size(90, 20)
         Me.TextBox27.TabIndex = 66
         Me.TextBox27.ReadOnly = True
         '
@@ -745,61 +745,61 @@
         '
         Me.CheckBox7.Location = New System.Drawing.Point(8, 248)
         Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox7.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox7.TabIndex = 67
         Me.CheckBox7.Text = "Fonte 7"
         Me.CheckBox7.ForeColor = System.Drawing.Color.White
         '
         'TextBox36
         '
-        Me.TextBox36.Location = New System.Drawing.Point(170, 248)
+        Me.TextBox36.Location = New System.Drawing.Point(125, 248)
         Me.TextBox36.Name = "TextBox36"
-        Me.TextBox36.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox36.Size = New System.Drawing.Size(68, 20)
         Me.TextBox36.TabIndex = 68
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(260, 248)
+        Me.Label22.Location = New System.Drawing.Point(200, 248)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(65, 20)
+        Me.Label22.Size = New System.Drawing.Size(55, 20)
         Me.Label22.TabIndex = 69
         Me.Label22.ForeColor = System.Drawing.Color.White
         '
         'TextBox33
         '
-        Me.TextBox33.Location = New System.Drawing.Point(330, 248)
+        Me.TextBox33.Location = New System.Drawing.Point(260, 248)
         Me.TextBox33.Name = "TextBox33"
-        Me.TextBox33.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox33.Size = New System.Drawing.Size(68, 20)
         Me.TextBox33.TabIndex = 70
         '
         'TextBox34
         '
-        Me.TextBox34.Location = New System.Drawing.Point(420, 248)
+        Me.TextBox34.Location = New System.Drawing.Point(335, 248)
         Me.TextBox34.Name = "TextBox34"
-        Me.TextBox34.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox34.Size = New System.Drawing.Size(68, 20)
         Me.TextBox34.TabIndex = 71
         '
         'TextBox35
         '
-        Me.TextBox35.Location = New System.Drawing.Point(510, 248)
+        Me.TextBox35.Location = New System.Drawing.Point(410, 248)
         Me.TextBox35.Name = "TextBox35"
-        Me.TextBox35.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox35.Size = New System.Drawing.Size(68, 20)
         Me.TextBox35.TabIndex = 72
         '
         'CheckBox15
         '
-        Me.CheckBox15.Location = New System.Drawing.Point(600, 248)
+        Me.CheckBox15.Location = New System.Drawing.Point(485, 248)
         Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Size = New System.Drawing.Size(70, 22)
+        Me.CheckBox15.Size = New System.Drawing.Size(65, 22)
         Me.CheckBox15.TabIndex = 73
         Me.CheckBox15.Text = "Padrão"
         Me.CheckBox15.ForeColor = System.Drawing.Color.White
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(680, 248)
+        Me.TextBox32.Location = New System.Drawing.Point(555, 248)
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox32.Size = New System.Drawing.Size(90, 20)
         Me.TextBox32.TabIndex = 74
         Me.TextBox32.ReadOnly = True
         '
@@ -807,50 +807,50 @@
         '
         Me.CheckBox13.Location = New System.Drawing.Point(8, 282)
         Me.CheckBox13.Name = "CheckBox13"
-        Me.CheckBox13.Size = New System.Drawing.Size(150, 22)
+        Me.CheckBox13.Size = New System.Drawing.Size(110, 22)
         Me.CheckBox13.TabIndex = 75
         Me.CheckBox13.Text = "Fonte 8"
         Me.CheckBox13.ForeColor = System.Drawing.Color.White
         '
         'TextBox42
         '
-        Me.TextBox42.Location = New System.Drawing.Point(170, 282)
+        Me.TextBox42.Location = New System.Drawing.Point(125, 282)
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox42.Size = New System.Drawing.Size(68, 20)
         Me.TextBox42.TabIndex = 76
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(330, 282)
+        Me.TextBox39.Location = New System.Drawing.Point(260, 282)
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox39.Size = New System.Drawing.Size(68, 20)
         Me.TextBox39.TabIndex = 77
         '
         'TextBox40
         '
-        Me.TextBox40.Location = New System.Drawing.Point(420, 282)
+        Me.TextBox40.Location = New System.Drawing.Point(335, 282)
         Me.TextBox40.Name = "TextBox40"
-        Me.TextBox40.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox40.Size = New System.Drawing.Size(68, 20)
         Me.TextBox40.TabIndex = 78
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(510, 282)
+        Me.TextBox41.Location = New System.Drawing.Point(410, 282)
         Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.Size = New System.Drawing.Size(80, 20)
+        Me.TextBox41.Size = New System.Drawing.Size(68, 20)
         Me.TextBox41.TabIndex = 79
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(680, 282)
+        Me.TextBox38.Location = New System.Drawing.Point(555, 282)
         Me.TextBox38.Name = "TextBox38"
-        Me.TextBox38.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox38.Size = New System.Drawing.Size(90, 20)
         Me.TextBox38.TabIndex = 80
         Me.TextBox38.ReadOnly = True
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(510, 330)
+        Me.Button2.Location = New System.Drawing.Point(335, 330)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(110, 30)
         Me.Button2.TabIndex = 81
@@ -858,18 +858,18 @@
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(630, 336)
+        Me.Label11.Location = New System.Drawing.Point(500, 336)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(45, 20)
+        Me.Label11.Size = New System.Drawing.Size(50, 20)
         Me.Label11.TabIndex = 82
         Me.Label11.Text = "Total"
         Me.Label11.ForeColor = System.Drawing.Color.White
         '
         'TextBox37
         '
-        Me.TextBox37.Location = New System.Drawing.Point(680, 334)
+        Me.TextBox37.Location = New System.Drawing.Point(555, 334)
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox37.Size = New System.Drawing.Size(90, 20)
         Me.TextBox37.TabIndex = 83
         Me.TextBox37.ReadOnly = True
         '
@@ -877,7 +877,7 @@
         '
         Me.GroupBox6.Location = New System.Drawing.Point(16, 70)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(860, 380)
+        Me.GroupBox6.Size = New System.Drawing.Size(760, 380)
         Me.GroupBox6.TabIndex = 84
         Me.GroupBox6.Text = "Estimativa da carga orgânica"
         Me.GroupBox6.ForeColor = System.Drawing.Color.White
@@ -997,7 +997,7 @@
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(650, 462)
+        Me.Button1.Location = New System.Drawing.Point(540, 462)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(104, 36)
         Me.Button1.TabIndex = 99
@@ -1005,7 +1005,7 @@
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(770, 462)
+        Me.Button3.Location = New System.Drawing.Point(660, 462)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(104, 36)
         Me.Button3.TabIndex = 100
@@ -1015,7 +1015,7 @@
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.SystemColors.Highlight
-        Me.ClientSize = New System.Drawing.Size(890, 510)
+        Me.ClientSize = New System.Drawing.Size(780, 510)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBox43)
         Me.Controls.Add(Me.Label2)

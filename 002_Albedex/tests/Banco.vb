@@ -1,6 +1,8 @@
 Imports System.IO
 Imports Mono.Data.Sqlite
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each test works on its own copy of the database, made from resol.sql, in the pt-BR culture
 ''' the program expects.
