@@ -41,12 +41,12 @@
         Me.lblAterro.Size = New System.Drawing.Size(528, 48)
         Me.lblAterro.TabIndex = 1
         Me.lblAterro.Text = "Aterro Sanitário"
-        Me.lblAterro.ForeColor = System.Drawing.Color.White
         Me.lblAterro.BackColor = System.Drawing.Color.Silver
         Me.lblAterro.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lblAterro.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold)
         Me.lblAterro.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblAterro.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblAterro.ForeColor = System.Drawing.Color.Black
         '
         'lblETE
         '
@@ -55,12 +55,12 @@
         Me.lblETE.Size = New System.Drawing.Size(528, 48)
         Me.lblETE.TabIndex = 2
         Me.lblETE.Text = "Estação de Tratamento de Esgoto"
-        Me.lblETE.ForeColor = System.Drawing.Color.White
         Me.lblETE.BackColor = System.Drawing.Color.Silver
         Me.lblETE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lblETE.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold)
         Me.lblETE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblETE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblETE.ForeColor = System.Drawing.Color.Black
         '
         'lblConfiguracoes
         '
@@ -69,12 +69,12 @@
         Me.lblConfiguracoes.Size = New System.Drawing.Size(528, 48)
         Me.lblConfiguracoes.TabIndex = 3
         Me.lblConfiguracoes.Text = "Configurações"
-        Me.lblConfiguracoes.ForeColor = System.Drawing.Color.White
         Me.lblConfiguracoes.BackColor = System.Drawing.Color.Silver
         Me.lblConfiguracoes.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lblConfiguracoes.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold)
         Me.lblConfiguracoes.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblConfiguracoes.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblConfiguracoes.ForeColor = System.Drawing.Color.Black
         '
         'Button1
         '
