@@ -1,0 +1,74 @@
+''' <summary>
+''' Management needs, energy use and final use: each screen's OK keeps its figures for the save.
+''' </summary>
+Public Class UsoTests
+
+    <Fact>
+    Public Sub Gerenciamento_guarda_comentario_e_necessidades()
+        Novo_Banco()
+        Dim comentario As New frmComentarioGerenciamento
+        comentario.Show()
+        comentario.TextBox1.Text = "Operado pela prefeitura"
+        comentario.btnOK.PerformClick()
+        Dim interno As New frmUsoInterno
+        interno.Show()
+        interno.TextBox1.Text = "20"
+        interno.TextBox2.Text = "500"
+        interno.btnOK.PerformClick()
+        Dim externo As New frmUsoExterno
+        externo.Show()
+        externo.TextBox1.Text = "30"
+        externo.btnCancelar.PerformClick()
+        Assert.Equal("Operado pela prefeitura", Geren_ETE)
+        Assert.Equal(20, Necessidade_Int_Ele)
+        Assert.Equal(500, Necessidade_Int_Calor)
+        Assert.Equal(0, Necessidade_Ext_Ele)
+    End Sub
+
+    ''' <summary>
+    ''' The electricity left by the gas use, at the engine efficiency, bounds what can be used.
+    ''' </summary>
+    <Fact>
+    Public Sub Eletricidade_util_usa_o_rendimento_do_periodo()
+        Novo_Banco()
+        conversao = 1000
+        Necessidade_Int_Ele = 100
+        Dim periodo As New m_frmEletricidadePeriodo
+        periodo.Show()
+        periodo.TextBox1.Text = "2010"
+        periodo.TextBox2.Text = "2020"
+        periodo.TextBox3.Text = "30"
+        periodo.btnOK.PerformClick()
+        Assert.Equal(0.3, Rend, 6)
+        Assert.Equal(2020, ano_final)
+        Dim util As New m_frmEletricidadeUtil
+        util.Show()
+        util.CheckBox1.Checked = True
+        util.CheckBox3.Checked = True
+        util.TextBox1.Text = "150"
+        util.btnCalcular.PerformClick()
+        Assert.True(util.btnOK.Enabled)
+        util.btnOK.PerformClick()
+        Assert.Equal(250, eletricidade_usada)
+        Assert.Equal(150, Bio_ele_venda)
+        Assert.Equal(1, indice_E)
+    End Sub
+
+    <Fact>
+    Public Sub Uso_final_guarda_consumos_e_precos()
+        Novo_Banco()
+        indice_F = 0
+        Dim eletricidade As New m_frmEletricidade
+        eletricidade.Show()
+        eletricidade.TextBox1.Text = "5000"
+        eletricidade.TextBox2.Text = "0,45"
+        eletricidade.TextBox3.Text = "1200"
+        eletricidade.btnOK.PerformClick()
+        Assert.Equal(0.45, Utilizacao_Preco_ELE, 6)
+        Assert.Equal(1200, Utilizacao_Consumo_ELE_Gas)
+        Assert.Equal(1, indice_F)
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is m_frmIndice Then f.Hide()
+        Next
+    End Sub
+End Class
