@@ -82,10 +82,7 @@ Namespace Global.SoftwareFX.ChartFX.Lite
             End While
         End Sub
 
-        Public Property Value(ByVal serie As Integer, ByVal point As Integer) As Double
-            Get
-                Return series(serie)(point)
-            End Get
+        Public WriteOnly Property Value(ByVal serie As Integer, ByVal point As Integer) As Double
             Set(ByVal v As Double)
                 Grow(series, serie)
                 If series(serie) Is Nothing Then series(serie) = New List(Of Double)
@@ -94,10 +91,7 @@ Namespace Global.SoftwareFX.ChartFX.Lite
             End Set
         End Property
 
-        Public Property Legend(ByVal point As Integer) As String
-            Get
-                Return legends(point)
-            End Get
+        Public WriteOnly Property Legend(ByVal point As Integer) As String
             Set(ByVal v As String)
                 Grow(legends, point)
                 legends(point) = v
@@ -105,10 +99,7 @@ Namespace Global.SoftwareFX.ChartFX.Lite
             End Set
         End Property
 
-        Public Property SerLeg(ByVal serie As Integer) As String
-            Get
-                Return seriesLegends(serie)
-            End Get
+        Public WriteOnly Property SerLeg(ByVal serie As Integer) As String
             Set(ByVal v As String)
                 Grow(seriesLegends, serie)
                 seriesLegends(serie) = v

@@ -175,10 +175,7 @@ Namespace Global.System.Data.OleDb
             Inner = New SqliteDataAdapter(selectCommand.Prepare())
         End Sub
 
-        Public Property UpdateCommand() As OleDbCommand
-            Get
-                Return New OleDbCommand(Inner.UpdateCommand)
-            End Get
+        Public WriteOnly Property UpdateCommand() As OleDbCommand
             Set(ByVal value As OleDbCommand)
                 Inner.UpdateCommand = value.Prepare()
             End Set

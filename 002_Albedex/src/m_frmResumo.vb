@@ -22,10 +22,8 @@ Public Class m_frmResumo
 
         ' The credit period's recovered methane (10³ m³) and its value, as charts 4 and 5 draw them.
         Dim recuperado As Double = 0
-        Dim credito As Double = 0
         For i As Integer = 0 To intervalo - 1
             recuperado += Matriz_Vazao_75(i + inicio_matriz_credito - 1) * (1 - Baseline_queima)
-            credito += Matriz_Vazao_75(i + inicio_matriz_credito - 1) * (1 - Baseline_queima) * 21 * Valor_Credito_Carbono
         Next
 
         resumo1 = coleta12
@@ -42,7 +40,7 @@ Public Class m_frmResumo
         resumo12 = INVESTIMENTO_GAS
         resumo13 = CUSTO_GERACAO_ELETRICA
         resumo14 = CUSTO_USO_GAS
-        resumo15 = credito
+        resumo15 = recuperado * 21 * Valor_Credito_Carbono
         resumo16 = 0
         resumo17 = recuperado * densidade_metano
         resumo18 = recuperado

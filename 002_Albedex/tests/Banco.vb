@@ -18,7 +18,7 @@ Public Module Banco
             End Using
         End Using
         sConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & arquivo
-        endereco_bd = Path.Combine(AppDomain.CurrentDomain.BaseDirectory)
+        endereco_bd = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
     Public Function Consulta(ByVal sql As String) As Object
