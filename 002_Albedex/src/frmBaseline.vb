@@ -10,8 +10,8 @@ Public Class frmBaseline
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Tx_Coleta_biogas = Val(TextBox1.Text) / 100
-        Baseline_queima = Val(TextBox2.Text) / 100
+        Tx_Coleta_biogas = CDbl("0" & TextBox1.Text) / 100
+        Baseline_queima = CDbl("0" & TextBox2.Text) / 100
         Me.Close()
     End Sub
 

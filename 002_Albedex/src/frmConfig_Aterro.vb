@@ -319,7 +319,7 @@ Partial Public Class frmConfig_Aterro
         Next
         Dim cmd As New OleDb.OleDbCommand("INSERT INTO " & tabela & " (" & Join(nomes, ",") & ") VALUES (" & Join(marcas, ",") & ")", connect)
         For i As Integer = 0 To nomes.Length - 1
-            cmd.Parameters.Add(New OleDb.OleDbParameter("@" & nomes(i), OleDb.OleDbType.Double)).Value = Val(caixas(primeira + i).Text)
+            cmd.Parameters.Add(New OleDb.OleDbParameter("@" & nomes(i), OleDb.OleDbType.Double)).Value = CDbl("0" & caixas(primeira + i).Text)
         Next
         cmd.ExecuteNonQuery()
         connect.Close()

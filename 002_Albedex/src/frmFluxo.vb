@@ -6,8 +6,8 @@
 Public Class frmFluxo
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        FluxoDiarioRDS = Val(TextBox1.Text)
-        Taxa_crescimento_fluxo = Val(TextBox2.Text) / 100
+        FluxoDiarioRDS = CDbl("0" & TextBox1.Text)
+        Taxa_crescimento_fluxo = CDbl("0" & TextBox2.Text) / 100
         Me.Close()
     End Sub
 

@@ -83,6 +83,7 @@ Public Class frmGeracao_Disposicao_RSD
                     Modprobio.Cap_Massica = 0
                     Dim k As Integer = 0
                     Modprobio.tonel = 0
+                    Modprobio.Media_Deposicao_RS_Anual = 0
 
                     For Y = 0 To Modprobio.Interv_Deposicao
                         Modprobio.Matriz_Lixo_Gerado(Y) = Modprobio.Matriz_Crec_Pop(Y) * Modprobio.Tx_Geracao

@@ -42,7 +42,7 @@ Public Class frmLocalizacaoAterro
         Cid_ETE = txtCidade.Text
         Est_ETE = txtEstado.Text
         Bairro_Aterro = txtBairro.Text
-        Area_Aterro = Val(txtArea.Text)
+        Area_Aterro = CDbl("0" & txtArea.Text)
         Industria_Aterro = txtIndustria.Text
         Gasoduto_Aterro = txtGasoduto.Text
         Consultor = txtConsultor.Text

@@ -141,7 +141,7 @@ Public Class frmRegistoFotoAterro
             num_fot = num_fot + 1
             ' After the reverse, element 0 is the file name. For example, "C:\fotos\a.jpg" becomes
             ' {"a.jpg", "fotos", "C:"}.
-            Dim filePathArr() As String = Split(Me.lblFilePath.Text, "\", , CompareMethod.Binary)
+            Dim filePathArr() As String = Split(Me.lblFilePath.Text, Path.DirectorySeparatorChar, , CompareMethod.Binary)
             Array.Reverse(filePathArr)
             Dim PictureStream As New MemoryStream()
             ' RawFormat keeps the encoding the image was loaded with.
@@ -239,7 +239,7 @@ Public Class frmRegistoFotoAterro
 		' Same flow as btnSave_Click, but for the neighbourhood table and counter.
 		If Me.lblFilePath1.Text <> "" Then
 			num_fot_viz = num_fot_viz + 1
-			Dim filePathArr() As String = Split(Me.lblFilePath1.Text, "\", , CompareMethod.Binary)
+			Dim filePathArr() As String = Split(Me.lblFilePath1.Text, Path.DirectorySeparatorChar, , CompareMethod.Binary)
 			Array.Reverse(filePathArr)
 			Dim PictureStream As New MemoryStream()
 			Me.PictureBox1.Image.Save(PictureStream, Me.PictureBox1.Image.RawFormat)

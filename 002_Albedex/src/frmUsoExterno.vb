@@ -9,8 +9,8 @@ Public Class frmUsoExterno
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Necessidade_Ext_Ele = Val(TextBox1.Text)
-        Necessidade_Ext_Calor = Val(TextBox2.Text)
+        Necessidade_Ext_Ele = CDbl("0" & TextBox1.Text)
+        Necessidade_Ext_Calor = CDbl("0" & TextBox2.Text)
         m_frm_Aterro.lblGerenciamento.BackColor = Color.FromArgb(142, 199, 32)
         Me.Close()
     End Sub

@@ -146,7 +146,7 @@ Public Class frmValoresVazao
         For I = 0 To numdados - 1
             Dim r As dsVazao.VazaoRow = CType(DsVazao1.Vazao.NewRow, dsVazao.VazaoRow)
             r.Ano = Matriz_Vazao(I, 0)
-            r._Vazão__10__m__ano_ = Format(Val(Matriz_Vazao(I, 1)), "0#.00")
+            r._Vazão__10__m__ano_ = Format(CDbl(Matriz_Vazao(I, 1)), "0#.00")
             DsVazao1.Vazao.Rows.Add(r)
         Next
         With DataGrid1

@@ -4,9 +4,9 @@
 Public Class m_frmEletricidade
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Utilizacao_Consumo_ELE = Val(TextBox1.Text)
+        Utilizacao_Consumo_ELE = CDbl("0" & TextBox1.Text)
         Utilizacao_Preco_ELE = CDbl("0" & TextBox2.Text)
-        Utilizacao_Consumo_ELE_Gas = Val(TextBox3.Text)
+        Utilizacao_Consumo_ELE_Gas = CDbl("0" & TextBox3.Text)
         indice_F = 1
         Me.Close()
     End Sub

@@ -6,7 +6,7 @@ Public Class m_frmEletricidadePeriodo
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ano_inicial = Val(TextBox1.Text)
         ano_final = Val(TextBox2.Text)
-        Rend = Val(TextBox3.Text) / 100
+        Rend = CDbl("0" & TextBox3.Text) / 100
         m_frm_EstimaUsoEnergetico.lblEletricidadePeriodo.BackColor = Color.FromArgb(142, 199, 32)
         Me.Close()
     End Sub

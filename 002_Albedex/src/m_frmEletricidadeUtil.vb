@@ -13,7 +13,7 @@ Public Class m_frmEletricidadeUtil
     Private Sub btnCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcular.Click
         If CheckBox1.Checked Then Bio_ele_int = Necessidade_Int_Ele Else Bio_ele_int = 0
         If CheckBox2.Checked Then Bio_ele_ext = Necessidade_Ext_Ele Else Bio_ele_ext = 0
-        If CheckBox3.Checked Then Bio_ele_venda = Val(TextBox1.Text) Else Bio_ele_venda = 0
+        If CheckBox3.Checked Then Bio_ele_venda = CDbl("0" & TextBox1.Text) Else Bio_ele_venda = 0
         eletricidade_usada = Bio_ele_int + Bio_ele_ext + Bio_ele_venda
         If eletricidade_usada > conversao * Rend Then
             MsgBox("Quantidade utilizada maior que disponível", vbInformation, "Biogás")

@@ -119,7 +119,7 @@ Public Class m_frmGas
             lblSobra.Text = "Gás disponível para uso elétrico (m³ CH4/mês) " & FormatNumber(sobra, 0)
         End If
 
-        TextBox16.Text = FormatNumber(gas_venda, 0)
+        TextBox16.Text = FormatNumber(gas_venda, 0, , , TriState.False)
 
         ' OK becomes available only after a calculation passes the supply check.
         btnOK.Enabled = True

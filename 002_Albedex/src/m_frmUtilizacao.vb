@@ -4,7 +4,7 @@
 Public Class m_frmUtilizacao
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Utilizacao_Consumo_GAS = Val(TextBox1.Text)
+        Utilizacao_Consumo_GAS = CDbl("0" & TextBox1.Text)
         Utilizacao_Preco_Gas = CDbl("0" & TextBox2.Text)
         indice_F = 1
         Me.Close()

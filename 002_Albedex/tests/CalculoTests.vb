@@ -40,6 +40,17 @@ Public Class CalculoTests
         rsd.btnOK.PerformClick()
         Assert.Equal(3, MetodoCalculoAterro)
         Assert.Equal(20, Interv_Producao)
+        ' A second run of the same data gives the same accumulated waste.
+        Dim acumulado As String = Matriz_Deposicao_Anual(5)
+        rsd = New frmGeracao_Disposicao_RSD
+        rsd.Show()
+        rsd.RadioButton2.Checked = True
+        rsd.TextBox2.Text = "2000"
+        rsd.TextBox3.Text = "2005"
+        rsd.CheckBox1.Checked = True
+        rsd.TextBox12.Text = "100000"
+        rsd.btnOK.PerformClick()
+        Assert.Equal(acumulado, Matriz_Deposicao_Anual(5))
 
         Dim metano As New frmValoresMetano
         metano.Show()
@@ -76,7 +87,7 @@ Public Class CalculoTests
                                       For Each f As Form In Application.OpenForms
                                           If TypeOf f Is frmFluxo Then
                                               resposta.Stop()
-                                              CType(f, frmFluxo).TextBox1.Text = "10"
+                                              CType(f, frmFluxo).TextBox1.Text = "10,5"
                                               CType(f, frmFluxo).btnOK.PerformClick()
                                               Exit For
                                           End If
@@ -88,8 +99,8 @@ Public Class CalculoTests
         rsd.btnOK.PerformClick()
         Assert.Equal(2, MetodoCalculoAterro)
         Assert.Equal(3, Matriz_Fluxo_Anual.Length)
-        Assert.Equal(3650000.0, CDbl(Matriz_Fluxo_Anual(2)))
-        Assert.Equal(3650000.0 * 3, Resd_Aterrado)
+        Assert.Equal(3832500.0, CDbl(Matriz_Fluxo_Anual(2)))
+        Assert.Equal(3832500.0 * 3, Resd_Aterrado)
 
         Dim metano As New frmValoresMetano
         metano.Show()
@@ -97,6 +108,6 @@ Public Class CalculoTests
         metano.TextBox2.Text = "170"
         metano.btnOK.PerformClick()
         Assert.Equal(1, Usa_Populacao)
-        Assert.Equal(0.05 * 170 * 3650000.0 / 1000, Matriz_Vazao_75(0), 6)
+        Assert.Equal(0.05 * 170 * 3832500.0 / 1000, Matriz_Vazao_75(0), 6)
     End Sub
 End Class

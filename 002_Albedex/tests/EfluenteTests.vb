@@ -32,6 +32,10 @@ Public Class EfluenteTests
         Assert.Equal(Q_Total, Vazao_Min_ETE)
         Assert.Equal("Janeiro", Mes_Vazao_Min_ETE)
         vazao.Close()
+        Dim tabela As New frmValoresVazao
+        tabela.Show()
+        Assert.Equal(Format(Q_Total, "0#.00"), tabela.DsVazao1.Vazao.Rows(0)(1))
+        tabela.Close()
 
         Dim potencia As New frmCalcularPotenciaAterro
         potencia.Show()

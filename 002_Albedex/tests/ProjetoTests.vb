@@ -34,6 +34,7 @@ Public Class ProjetoTests
         frm.txtLegenda.Text = "Entrada"
         frm.btnSave.PerformClick()
         Assert.Equal("Entrada", Consulta("SELECT Legenda FROM Registro_Foto_Aterro WHERE Num_Cod = 4"))
+        Assert.Equal("albedex_foto.bmp", Consulta("SELECT FileName FROM Registro_Foto_Aterro WHERE Num_Cod = 4"))
         frm.lstPictures.SelectedIndex = 0
         frm.btnDelete.PerformClick()
         Assert.Equal(0L, Consulta("SELECT COUNT(*) FROM Registro_Foto_Aterro"))
@@ -46,7 +47,7 @@ Public Class ProjetoTests
         Dim frm As New frmConfig_Aterro
         frm.Show()
         frm.TextBox14.Text = "350"
-        frm.TextBox23.Text = "1200"
+        frm.TextBox23.Text = "1200,5"
         frm.txtNumero_Quarteirao.Text = "7"
         frm.btnOK.PerformClick()
         uni_Dreno = 0
@@ -54,7 +55,7 @@ Public Class ProjetoTests
         Carrega_Constantes_Eletricidade()
         Carrega_Constantes()
         Assert.Equal(350, uni_Dreno)
-        Assert.Equal(1200, grupo_nacional)
+        Assert.Equal(1200.5, grupo_nacional)
         Assert.Equal(7, Numero_quateirao)
         Assert.Equal(1L, Consulta("SELECT COUNT(*) FROM Const_Gas"))
     End Sub

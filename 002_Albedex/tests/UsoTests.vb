@@ -12,7 +12,7 @@ Public Class UsoTests
         comentario.btnOK.PerformClick()
         Dim interno As New frmUsoInterno
         interno.Show()
-        interno.TextBox1.Text = "20"
+        interno.TextBox1.Text = "12,5"
         interno.TextBox2.Text = "500"
         interno.btnOK.PerformClick()
         Dim externo As New frmUsoExterno
@@ -20,9 +20,31 @@ Public Class UsoTests
         externo.TextBox1.Text = "30"
         externo.btnCancelar.PerformClick()
         Assert.Equal("Operado pela prefeitura", Geren_ETE)
-        Assert.Equal(20, Necessidade_Int_Ele)
+        Assert.Equal(12.5, Necessidade_Int_Ele)
         Assert.Equal(500, Necessidade_Int_Calor)
         Assert.Equal(0, Necessidade_Ext_Ele)
+    End Sub
+
+    ''' <summary>
+    ''' The gas used is the heat needs chosen plus the sale; the sale box keeps a figure that a
+    ''' second Calcular reads the same.
+    ''' </summary>
+    <Fact>
+    Public Sub Gas_usado_soma_necessidades_e_venda()
+        Novo_Banco()
+        Projeto = 2
+        Vazao_Min_ETE = 5000
+        Necessidade_Int_Calor = 800
+        Dim gas As New m_frmGas
+        gas.Show()
+        gas.CheckBox8.Checked = True
+        gas.CheckBox9.Checked = True
+        gas.TextBox16.Text = "1000"
+        gas.btnCalcular.PerformClick()
+        gas.btnCalcular.PerformClick()
+        Assert.Equal(1800, gas_usado)
+        Assert.Equal(3200, sobra)
+        gas.Hide()
     End Sub
 
     ''' <summary>
@@ -37,20 +59,20 @@ Public Class UsoTests
         periodo.Show()
         periodo.TextBox1.Text = "2010"
         periodo.TextBox2.Text = "2020"
-        periodo.TextBox3.Text = "30"
+        periodo.TextBox3.Text = "32,5"
         periodo.btnOK.PerformClick()
-        Assert.Equal(0.3, Rend, 6)
+        Assert.Equal(0.325, Rend, 6)
         Assert.Equal(2020, ano_final)
         Dim util As New m_frmEletricidadeUtil
         util.Show()
         util.CheckBox1.Checked = True
         util.CheckBox3.Checked = True
-        util.TextBox1.Text = "150"
+        util.TextBox1.Text = "150,5"
         util.btnCalcular.PerformClick()
         Assert.True(util.btnOK.Enabled)
         util.btnOK.PerformClick()
-        Assert.Equal(250, eletricidade_usada)
-        Assert.Equal(150, Bio_ele_venda)
+        Assert.Equal(250.5, eletricidade_usada)
+        Assert.Equal(150.5, Bio_ele_venda)
         Assert.Equal(1, indice_E)
     End Sub
 
@@ -62,10 +84,10 @@ Public Class UsoTests
         eletricidade.Show()
         eletricidade.TextBox1.Text = "5000"
         eletricidade.TextBox2.Text = "0,45"
-        eletricidade.TextBox3.Text = "1200"
+        eletricidade.TextBox3.Text = "1100,25"
         eletricidade.btnOK.PerformClick()
         Assert.Equal(0.45, Utilizacao_Preco_ELE, 6)
-        Assert.Equal(1200, Utilizacao_Consumo_ELE_Gas)
+        Assert.Equal(1100.25, Utilizacao_Consumo_ELE_Gas)
         Assert.Equal(1, indice_F)
         For Each f As Form In Application.OpenForms
             If TypeOf f Is m_frmIndice Then f.Hide()
