@@ -30,27 +30,22 @@ Public Class CalculoTests
         Ano_Atual = 2010
         Tx_Coleta_biogas = 0.5
         Projeto = 1
-        Dim rsd As New frmGeracao_Disposicao_RSD
-        rsd.Show()
-        rsd.RadioButton2.Checked = True
-        rsd.TextBox2.Text = "2000"
-        rsd.TextBox3.Text = "2005"
-        rsd.CheckBox1.Checked = True
-        rsd.TextBox12.Text = "100000"
-        rsd.btnOK.PerformClick()
+        ' A second run of the same data gives the same accumulated waste.
+        Dim acumulado As String = Nothing
+        For vez As Integer = 1 To 2
+            Dim rsd As New frmGeracao_Disposicao_RSD
+            rsd.Show()
+            rsd.RadioButton2.Checked = True
+            rsd.TextBox2.Text = "2000"
+            rsd.TextBox3.Text = "2005"
+            rsd.CheckBox1.Checked = True
+            rsd.TextBox12.Text = "100000"
+            rsd.btnOK.PerformClick()
+            If vez = 2 Then Assert.Equal(acumulado, Matriz_Deposicao_Anual(5))
+            acumulado = Matriz_Deposicao_Anual(5)
+        Next
         Assert.Equal(3, MetodoCalculoAterro)
         Assert.Equal(20, Interv_Producao)
-        ' A second run of the same data gives the same accumulated waste.
-        Dim acumulado As String = Matriz_Deposicao_Anual(5)
-        rsd = New frmGeracao_Disposicao_RSD
-        rsd.Show()
-        rsd.RadioButton2.Checked = True
-        rsd.TextBox2.Text = "2000"
-        rsd.TextBox3.Text = "2005"
-        rsd.CheckBox1.Checked = True
-        rsd.TextBox12.Text = "100000"
-        rsd.btnOK.PerformClick()
-        Assert.Equal(acumulado, Matriz_Deposicao_Anual(5))
 
         Dim metano As New frmValoresMetano
         metano.Show()
