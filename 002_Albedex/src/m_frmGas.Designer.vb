@@ -186,7 +186,7 @@ Partial Class m_frmGas
         '
         Me.CheckBox7.Location = New System.Drawing.Point(8, 104)
         Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Size = New System.Drawing.Size(368, 16)
+        Me.CheckBox7.Size = New System.Drawing.Size(340, 22)
         Me.CheckBox7.TabIndex = 5
         Me.CheckBox7.Text = "Suprir necessidades externa de uso (m³ CH4/mês)"
         '
@@ -194,7 +194,7 @@ Partial Class m_frmGas
         '
         Me.CheckBox8.Location = New System.Drawing.Point(8, 72)
         Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Size = New System.Drawing.Size(368, 16)
+        Me.CheckBox8.Size = New System.Drawing.Size(340, 22)
         Me.CheckBox8.TabIndex = 4
         Me.CheckBox8.Text = "Suprir necessidades internas de uso (m³ CH4/mês)"
         '
@@ -202,7 +202,7 @@ Partial Class m_frmGas
         '
         Me.CheckBox9.Location = New System.Drawing.Point(8, 136)
         Me.CheckBox9.Name = "CheckBox9"
-        Me.CheckBox9.Size = New System.Drawing.Size(368, 16)
+        Me.CheckBox9.Size = New System.Drawing.Size(340, 22)
         Me.CheckBox9.TabIndex = 6
         Me.CheckBox9.Text = "Gás para a venda (m³ CH4/mês)"
         '
