@@ -739,11 +739,11 @@ Module Modprobio
     End Sub
 
     ''' <summary>
-    ''' Inserts the project header row. Images are written in their own encoding (RawFormat). When
-    ''' imagem1 or imagem2 is empty, the matching stream stays empty and an empty byte array is
-    ''' stored.
+    ''' Inserts the project header row and tells whether it was written. Images are written in
+    ''' their own encoding (RawFormat). When imagem1 or imagem2 is empty, the matching stream stays
+    ''' empty and an empty byte array is stored.
     ''' </summary>
-    Public Sub Carrega_BD_Projeto()
+    Public Function Carrega_BD_Projeto() As Boolean
         Dim arr() As String = Split(frm_LocalizacaoAterro.TextBox2.Text, "\")
         System.Array.Reverse(arr)
 
@@ -759,7 +759,7 @@ Module Modprobio
             frm_LocalizacaoAterro.PictureBox2.Image.Save(stream, frm_LocalizacaoAterro.PictureBox2.Image.RawFormat)
         End If
 
-        GetFileSize = stream.GetBuffer()
+        GetFileSize = stream.ToArray()
 
         stream.Close()
 
@@ -768,7 +768,7 @@ Module Modprobio
             frm_LocalizacaoAterro.PictureBox1.Image.Save(stream2, frm_LocalizacaoAterro.PictureBox1.Image.RawFormat)
         End If
 
-        GetFileSize2 = stream2.GetBuffer()
+        GetFileSize2 = stream2.ToArray()
 
         stream2.Close()
 
@@ -833,15 +833,17 @@ Module Modprobio
             connect.Open()
 
             cmd.ExecuteNonQuery()
-
-            connect.Close()
+            Return True
 
         Catch ex As Exception
-            ' Any failure is shown to the user and not rethrown, so the caller carries on.
+            ' Any failure is shown to the user and not rethrown; the caller stops on False.
             MessageBox.Show(ex.Message)
+            Return False
+        Finally
+            connect.Close()
         End Try
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Takes the highest Codigo_Unid as the code of the project just inserted. It must run after

@@ -61,7 +61,7 @@ Partial Public Class frmCalcularPotenciaAterro
 
         'Preenche o gráfico de biogás
 
-        Chart1.OpenData(SoftwareFX.ChartFX.Lite.COD.Values + SoftwareFX.ChartFX.Lite.COD.XValues, 1, Interv_Producao)
+        Chart1.OpenData(SoftwareFX.ChartFX.Lite.COD.Values + SoftwareFX.ChartFX.Lite.COD.XValues, 1, Interv_Producao + 1)
 
         For i As Integer = 0 To Interv_Producao
             ' Points are plotted rounded to whole kW, while the array keeps the full values.

@@ -9,7 +9,7 @@ Public Class frmCalcularVazaoAterro
 
     Private Sub frmCalcularVazaoAterro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Projeto = 1 Then
-            Chart1.OpenData(COD.Values, 2, UBound(Matriz_Vazao_75))
+            Chart1.OpenData(COD.Values, 2, UBound(Matriz_Vazao_75) + 1)
             For i As Integer = 0 To UBound(Matriz_Vazao_75)
                 Chart1.Value(0, i) = Matriz_Final(i)
                 Chart1.Value(1, i) = Matriz_Vazao_75(i)

@@ -100,9 +100,9 @@ Partial Public Class frmCalculoEfluente
                 TextBox44.Focus()
                 Exit Sub
             End If
-            ' An empty total, or one Val reads as 0, is rejected. The user has to run the
-            ' calculation with Button2 before confirming this method.
-            If TextBox37.Text = "" Or Val(TextBox37.Text) = 0 Then
+            ' An empty or zero total is rejected. The user has to run the calculation with
+            ' Button2 before confirming this method.
+            If TextBox37.Text = "" OrElse CDbl(TextBox37.Text) = 0 Then
                 MsgBox("Preencha a estimativa por matérial total", 64, "Biogás - Efluentes")
 
                 TextBox4.Focus()
@@ -419,9 +419,9 @@ Partial Public Class frmCalculoEfluente
 
     ''' <summary>
     ''' Recomputes every source's organic load and the grand total from the current boxes. A source
-    ''' contributes only when its box is checked and its first two coefficients are filled;
-    ''' otherwise it counts as 0. Each load is quantity × coefficient × coefficient × coefficient ×
-    ''' 30 / 67.
+    ''' contributes only when its box is checked and its quantity and first two coefficients are
+    ''' filled; otherwise it counts as 0. Each load is quantity × coefficient × coefficient ×
+    ''' coefficient × 30 / 67.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Cleared first, so the total box stays empty if any CDbl below throws. Button1 then
@@ -431,22 +431,21 @@ Partial Public Class frmCalculoEfluente
         If CheckBox1.Checked = True And TextBox2.Text <> "" And TextBox3.Text <> "" Then
 
 
-            ' The middle coefficient is read with CDbl, not Val, because the defaults are typed
-            ' with a decimal comma. Val stops at the comma, so "0,037" would give 0. Example with
-            ' the CheckBox8 defaults and 100 heads: 100 × 10 × 0,037 × 60 × 30 / 67 = 66600 / 67 ≈
-            ' 994,030.
-            ct1 = Val(TextBox4.Text) * Val(TextBox2.Text) * CDbl(TextBox3.Text) * Val(TextBox5.Text) * 30 / 67
+            ' The two coefficients are read with CDbl, not Val, because they may have a decimal
+            ' comma. Val stops at the comma, so "0,037" would give 0. Example with the CheckBox8
+            ' defaults and 100 heads: 100 × 10 × 0,037 × 60 × 30 / 67 = 66600 / 67 ≈ 994,030.
+            ct1 = Val(TextBox4.Text) * CDbl(TextBox2.Text) * CDbl(TextBox3.Text) * Val(TextBox5.Text) * 30 / 67
 
         Else
             ct1 = 0
         End If
         TextBox6.Text = FormatNumber(ct1, 3)
 
-        If CheckBox2.Checked = True And TextBox8.Text <> "" And TextBox9.Text <> "" Then
+        If CheckBox2.Checked = True And TextBox11.Text <> "" And TextBox8.Text <> "" And TextBox9.Text <> "" Then
 
-            ' Only the two coefficient boxes are tested in the condition. The quantity and the
-            ' third factor must already hold numbers when the box is checked, because CDbl raises
-            ' an exception on empty text.
+            ' The quantity and the two coefficient boxes are tested in the condition; an empty
+            ' quantity counts the source as 0. The third factor must already hold a number when
+            ' the box is checked, because CDbl raises an exception on empty text.
             ct2 = CDbl(TextBox11.Text) * CDbl(TextBox8.Text) * CDbl(TextBox9.Text) * CDbl(TextBox10.Text) * 30 / 67
 
         Else
@@ -455,7 +454,7 @@ Partial Public Class frmCalculoEfluente
 
         TextBox7.Text = FormatNumber(ct2, 3)
 
-        If CheckBox3.Checked = True And TextBox13.Text <> "" And TextBox14.Text <> "" Then
+        If CheckBox3.Checked = True And TextBox16.Text <> "" And TextBox13.Text <> "" And TextBox14.Text <> "" Then
 
             ct3 = CDbl(TextBox16.Text) * CDbl(TextBox13.Text) * CDbl(TextBox14.Text) * CDbl(TextBox15.Text) * 30 / 67
 
@@ -466,7 +465,7 @@ Partial Public Class frmCalculoEfluente
         TextBox12.Text = FormatNumber(ct3, 3)
 
 
-        If CheckBox4.Checked = True And TextBox18.Text <> "" And TextBox19.Text <> "" Then
+        If CheckBox4.Checked = True And TextBox21.Text <> "" And TextBox18.Text <> "" And TextBox19.Text <> "" Then
 
             ct4 = CDbl(TextBox21.Text) * CDbl(TextBox18.Text) * CDbl(TextBox19.Text) * CDbl(TextBox20.Text) * 30 / 67
 
@@ -476,7 +475,7 @@ Partial Public Class frmCalculoEfluente
 
         TextBox17.Text = FormatNumber(ct4, 3)
 
-        If CheckBox5.Checked = True And TextBox23.Text <> "" And TextBox24.Text <> "" Then
+        If CheckBox5.Checked = True And TextBox26.Text <> "" And TextBox23.Text <> "" And TextBox24.Text <> "" Then
 
             ct5 = CDbl(TextBox26.Text) * CDbl(TextBox23.Text) * CDbl(TextBox24.Text) * CDbl(TextBox25.Text) * 30 / 67
 
@@ -486,7 +485,7 @@ Partial Public Class frmCalculoEfluente
 
         TextBox22.Text = FormatNumber(ct5, 3)
 
-        If CheckBox6.Checked = True And TextBox28.Text <> "" And TextBox29.Text <> "" Then
+        If CheckBox6.Checked = True And TextBox31.Text <> "" And TextBox28.Text <> "" And TextBox29.Text <> "" Then
 
             ct6 = CDbl(TextBox31.Text) * CDbl(TextBox28.Text) * CDbl(TextBox29.Text) * CDbl(TextBox30.Text) * 30 / 67
 
@@ -496,7 +495,7 @@ Partial Public Class frmCalculoEfluente
 
         TextBox27.Text = FormatNumber(ct6, 3)
 
-        If CheckBox7.Checked = True And TextBox33.Text <> "" And TextBox34.Text <> "" Then
+        If CheckBox7.Checked = True And TextBox36.Text <> "" And TextBox33.Text <> "" And TextBox34.Text <> "" Then
 
             ct7 = CDbl(TextBox36.Text) * CDbl(TextBox33.Text) * CDbl(TextBox34.Text) * CDbl(TextBox35.Text) * 30 / 67
 
@@ -508,7 +507,7 @@ Partial Public Class frmCalculoEfluente
 
         ' The eighth source has no unit label and no defaults box. All four of its values come
         ' from the user.
-        If CheckBox13.Checked = True And TextBox39.Text <> "" And TextBox40.Text <> "" Then
+        If CheckBox13.Checked = True And TextBox42.Text <> "" And TextBox39.Text <> "" And TextBox40.Text <> "" Then
 
             ct8 = CDbl(TextBox42.Text) * CDbl(TextBox39.Text) * CDbl(TextBox40.Text) * CDbl(TextBox41.Text) * 30 / 67
 

@@ -179,8 +179,11 @@ Public Class frmContatoAterro
             ' This is incremented only after every child node exists, so the next add indexes
             ' the next contact.
             numero_Cont_ETE += 1
+            Limpar()
+        Else
+            MsgBox("Preencha o nome e o cargo", MsgBoxStyle.Information, "Aviso do Sistema")
+            txtNome.Focus()
         End If
-        Limpar()
     End Sub
     ''' <summary>
     ''' Evento usado para mudar o icone do usuário quando ele estiver expandindo a treeView

@@ -41,15 +41,15 @@ Public Class frmGeracao_Disposicao_RSD
 
                 Modprobio.Cap_Massica = Modprobio.Cap_Massica + CDbl(Modprobio.Matriz_Fluxo_Anual(Y))
             Next
-            Modprobio.tonel = Modprobio.Cap_Massica / tbAterro.Rows.Count
+            Modprobio.tonel = Modprobio.Cap_Massica / Math.Max(tbAterro.Rows.Count, 1)
 
         ElseIf RadioButton2.Checked = True Then
-            If TextBox2.Text <> "" Or TextBox3.Text <> "" Then
+            If TextBox2.Text <> "" And TextBox3.Text <> "" Then
                 Modprobio.MetodoCalculoAterro = 3
                 Valores_ano()
 
                 Modprobio.Mudanca_Dado_vermelho = 0
-                If TextBox11.Text <> "" Or TextBox12.Text <> "" Or TextBox13.Text <> "" Or TextBox14.Text <> "" Then
+                If TextBox11.Text <> "" And TextBox12.Text <> "" And TextBox13.Text <> "" And TextBox14.Text <> "" Then
                     Modprobio.Pop_atend = TextBox12.Text
                     Modprobio.populacao_atendida = Modprobio.Pop_atend
                     Modprobio.Tx_Cres_Pop = TextBox11.Text
@@ -107,17 +107,17 @@ Public Class frmGeracao_Disposicao_RSD
                     ' collected amount. For example, 2000–2010 gives k = 11.
                     Modprobio.tonel = Modprobio.tonel / k
                     Modprobio.tonel = Modprobio.tonel / 1000
-                    ' The divisor is closing minus opening. Equal years make it zero.
-                    Modprobio.Media_Deposicao_RS_Anual = Modprobio.Media_Deposicao_RS_Anual / Modprobio.Interv_Deposicao
+                    ' The sum runs over the k years from opening to closing, so it is divided by k.
+                    Modprobio.Media_Deposicao_RS_Anual = Modprobio.Media_Deposicao_RS_Anual / k
                     Modprobio.Media_Deposicao_RS_Anual = Modprobio.Media_Deposicao_RS_Anual / 1000
                     Modprobio.FluxoDiarioRDS = Modprobio.Resd_Aterrado
                     Modprobio.FluxoDiarioRDS = Modprobio.FluxoDiarioRDS / (365)
                     ' Daily flow is the waste deposited before the current year, spread over 365
                     ' days and over the years since opening (aux), then divided by 1000 to undo
                     ' the scaling. For example, Resd_Aterrado 36,500,000 with aux 10 gives
-                    ' 36,500,000 / 365 / 10 / 1000 = 10. If the opening year is the current year,
-                    ' aux is 0 and the division gives Infinity or NaN.
-                    Modprobio.FluxoDiarioRDS = Modprobio.FluxoDiarioRDS / (aux)
+                    ' 36,500,000 / 365 / 10 / 1000 = 10. If the opening year is the current year or
+                    ' later, nothing is deposited yet and the flow stays 0.
+                    If aux > 0 Then Modprobio.FluxoDiarioRDS = Modprobio.FluxoDiarioRDS / (aux)
                     Modprobio.FluxoDiarioRDS = Modprobio.FluxoDiarioRDS / 1000
                 Else
                     MsgBox("Informe os dados populacionais")
@@ -180,10 +180,18 @@ Public Class frmGeracao_Disposicao_RSD
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         GroupBox4.Visible = False
         If RadioButton1.Checked = True Then
-            Dim frm_Fluxo As New frmFluxo
+            ' The table built from the flow needs both years, so without them this falls back as
+            ' frmFluxo's Cancel does.
+            If TextBox2.Text = "" Or TextBox3.Text = "" Then
+                MsgBox("Informe os anos de abertura e fechamento.", MsgBoxStyle.Information, "Biogás")
+                Modprobio.FluxoDiarioRDS = 0
+            Else
+                Dim frm_Fluxo As New frmFluxo
 
-            frm_Fluxo.ShowDialog()
-            RadioButton4.Refresh()
+                frm_Fluxo.ShowDialog()
+                frm_Fluxo.Dispose()
+                RadioButton4.Refresh()
+            End If
         End If
         ' This handler runs on both check and uncheck. Only checking opens frmFluxo, but this test
         ' runs either way.
@@ -211,7 +219,6 @@ Public Class frmGeracao_Disposicao_RSD
         Button1.Visible = True
         Button2.Visible = True
         Button3.Visible = True
-        ' carrega_Ano appends without clearing, so each call adds the year range again.
         carrega_Ano()
 
     End Sub
@@ -229,6 +236,7 @@ Public Class frmGeracao_Disposicao_RSD
     End Sub
 
     Private Sub carrega_Ano()
+        ComboBox1.Items.Clear()
         For i As Integer = Modprobio.Ano_Inicial_Deposicao To Modprobio.Ano_Final_de_Deposicao
             ComboBox1.Items.Add(i)
         Next
@@ -393,10 +401,9 @@ Public Class frmGeracao_Disposicao_RSD
             MsgBox("Todas as linhas foram excluidas", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
-        Dim Dr() As DataRow
-        ' Button1 allows repeated years, so only the first row with the selected year is removed.
-        Dr = dsAterro.Tables(0).Select("Ano = '" & dtgAterro.Item(dtgAterro.CurrentRowIndex, 0) & "'")
-        dsAterro.Tables(0).Rows.Remove(Dr(0))
+        ' Button1 allows repeated years, so the selected row is taken from the grid's view, not
+        ' looked up by its year.
+        dsAterro.Tables(0).Rows.Remove(dsAterro.Tables(0).DefaultView(dtgAterro.CurrentRowIndex).Row)
 
     End Sub
 

@@ -47,7 +47,7 @@ Public Class frmLocalizacaoAterro
         Gasoduto_Aterro = txtGasoduto.Text
         Consultor = txtConsultor.Text
         Emp_Consultor = txtEmpConsultor.Text
-        Carrega_BD_Projeto()
+        If Not Carrega_BD_Projeto() Then Exit Sub
         Carrega_Ler_MAX_COD_ID()
         m_frm_Aterro.lblLocalizacao.BackColor = Color.FromArgb(142, 199, 32)
         Me.Close()

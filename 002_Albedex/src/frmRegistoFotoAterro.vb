@@ -146,7 +146,7 @@ Public Class frmRegistoFotoAterro
             Dim PictureStream As New MemoryStream()
             ' RawFormat keeps the encoding the image was loaded with.
             Me.PictureBox2.Image.Save(PictureStream, Me.PictureBox2.Image.RawFormat)
-            Dim pictureBits() As Byte = PictureStream.GetBuffer()
+            Dim pictureBits() As Byte = PictureStream.ToArray()
             PictureStream.Close()
             Dim keepRetrying As Boolean = True
             While (keepRetrying)
@@ -243,7 +243,7 @@ Public Class frmRegistoFotoAterro
 			Array.Reverse(filePathArr)
 			Dim PictureStream As New MemoryStream()
 			Me.PictureBox1.Image.Save(PictureStream, Me.PictureBox1.Image.RawFormat)
-			Dim pictureBits() As Byte = PictureStream.GetBuffer()
+			Dim pictureBits() As Byte = PictureStream.ToArray()
 			PictureStream.Close()
 			Dim keepRetrying As Boolean = True
 			While (keepRetrying)

@@ -26,14 +26,15 @@ Public Class m_frmColeta
 
         rowNew1.Numero_dreno = num_dreno_usado
 
-        rowNew1.preco_dreno = uni_Dreno
+        ' The price the cost was worked out from, typed or suggested.
+        rowNew1.preco_dreno = CDbl("0" & TextBox4.Text)
 
         ' Partial costs are stored with 2 decimals, while the text boxes show them with none.
         rowNew1.parcial_dreno = FormatNumber(CUST_DRENOS, 2)
 
         rowNew1.tamanho_tubulacao = Tam_Tubulacao
 
-        rowNew1.preco_tubulacao = uni_Tubulacao
+        rowNew1.preco_tubulacao = CDbl("0" & TextBox8.Text)
 
         rowNew1.parcial_tubulacao = FormatNumber(CUST_TUBULACAO, 2)
 
@@ -130,9 +131,12 @@ Public Class m_frmColeta
         ' them.
         Dim oCMD As New OleDb.OleDbCommandBuilder(oDA)
         Dim parentRows() As DataRow = rows.ToArray(GetType(DataRow))
-        oDA.Update(parentRows)
-        oDA.Dispose()
-        oConn.Close()
+        Try
+            oDA.Update(parentRows)
+        Finally
+            oDA.Dispose()
+            oConn.Close()
+        End Try
     End Sub
 
 

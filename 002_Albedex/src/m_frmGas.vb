@@ -10,9 +10,9 @@ Public Class m_frmGas
         If Projeto = 1 Then
             ReDim Matriz_Vazao(Interv_Producao, 1)
             For j As Int32 = 0 To Interv_Producao
-                ' Index 0 has no predecessor, so only j >= 1 is compared; the year is the index
-                ' offset by Ano_Inicial_Deposicao.
-                If j >= 1 Then If Matriz_Vazao_75(j) > Matriz_Vazao_75(j - 1) Then Vazao_max = Matriz_Vazao_75(j) : Ano_Max_Vazao = j + Ano_Inicial_Deposicao
+                ' Index 0 starts the running maximum, which each later year is compared with; the
+                ' year is the index offset by Ano_Inicial_Deposicao.
+                If j = 0 OrElse Matriz_Vazao_75(j) > Vazao_max Then Vazao_max = Matriz_Vazao_75(j) : Ano_Max_Vazao = j + Ano_Inicial_Deposicao
             Next
             'Potência elétrica disponível
             P_max = ((Vazao_max * 35.53) / 31536000) * 1000000
@@ -78,28 +78,29 @@ Public Class m_frmGas
 
         gas_usado = int_gas + ext_gas + gas_venda
 
-        ' These are assigned before the supply check, so they keep the entered values even when
-        ' the check rejects them.
-        Bio_gas_int = int_gas
-        Bio_gas_ext = ext_gas
-        Bio_gas_venda = gas_venda
-
         'disponibilidade
         If Projeto = 1 Then
             If gas_usado > gas_m3_ Then
                 MsgBox("Quantidade utilizada maior que disponível", vbInformation, "Biogás")
+                btnOK.Enabled = False
                 Exit Sub
             End If
         ElseIf Projeto = 2 Then
             If gas_usado > Vazao_Min_ETE Then
                 MsgBox("Quantidade utilizada maior que disponível", vbInformation, "Biogás")
+                btnOK.Enabled = False
                 Exit Sub
             End If
         End If
 
+        ' Assigned only once the supply check passes, so a rejected use is not kept.
+        Bio_gas_int = int_gas
+        Bio_gas_ext = ext_gas
+        Bio_gas_venda = gas_venda
+
         'Em mês
         If Projeto = 1 Then
-            sobra = gas_m3_ - (int_gas + ext_gas + Val(TextBox16.Text))
+            sobra = gas_m3_ - (int_gas + ext_gas + gas_venda)
 
             lblGas_Usado.Text = "Gás utilizado (m³ CH4/mês) " & FormatNumber(gas_usado, 0)
             lblSobra.Text = "Gás disponível para uso elétrico (m³ CH4/mês) " & FormatNumber(sobra, 0)
@@ -112,7 +113,7 @@ Public Class m_frmGas
             constante_graf = Vazao_max - sobra_mes
 
         ElseIf Projeto = 2 Then
-            sobra = Vazao_Min_ETE - (int_gas + ext_gas + Val(TextBox16.Text))
+            sobra = Vazao_Min_ETE - (int_gas + ext_gas + gas_venda)
             lblSobra.Text = FormatNumber(sobra, 0)
             conversao = sobra * 35.53 * 1000 / 1736640
             lblGas_Usado.Text = "Gás utilizado (m³ CH4/mês) " & FormatNumber(gas_usado, 0)
@@ -121,7 +122,7 @@ Public Class m_frmGas
 
         TextBox16.Text = FormatNumber(gas_venda, 0, , , TriState.False)
 
-        ' OK becomes available only after a calculation passes the supply check.
+        ' OK becomes available only while the last calculation passes the supply check.
         btnOK.Enabled = True
     End Sub
 

@@ -23,8 +23,9 @@ Public Class m_frmGasometro
 
     Private Sub CheckBox21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox21.CheckedChanged
         If CheckBox21.Checked = True Then
-            ' ReadOnly keeps the suggested cost from being edited while the box is checked.
-            TextBox34.Text = FormatNumber(uni_Gasometro, 0)
+            ' ReadOnly keeps the suggested cost from being edited while the box is checked. No
+            ' group separator, so Val reads the whole figure.
+            TextBox34.Text = FormatNumber(uni_Gasometro, 0, , , TriState.False)
             TextBox34.ReadOnly = True
         Else
             ' Unchecking clears the field so the user must enter a cost.
@@ -153,12 +154,14 @@ Public Class m_frmGasometro
 
         '(5) Executar atualização na fonte de dados
         '======================================================================================
-        da.Update(ar)
-
-        'Close Adapter
-        '--------------------------------------------------------------------------------------
-        da.Dispose()
-        conex.Close()
+        Try
+            da.Update(ar)
+        Finally
+            'Close Adapter
+            '----------------------------------------------------------------------------------
+            da.Dispose()
+            conex.Close()
+        End Try
 
 
     End Sub

@@ -8,6 +8,7 @@ Public Class m_frmGrafico
         Dim frm As System.Windows.Forms.Form
         frm = New frmBaseline
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = False
         frm = New frmCalcularVazaoAterro
         frm.Show()

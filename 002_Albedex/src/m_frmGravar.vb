@@ -19,9 +19,11 @@ Public Class m_frmGravar
             Mull = 1
             Dim frmR As New frmRelatorioAterro
             frmR.ShowDialog()
+            frmR.Dispose()
         ElseIf Mull = 1 Then
             Dim frmR As New frmRelatorioAterro
             frmR.ShowDialog()
+            frmR.Dispose()
         End If
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -21,6 +21,21 @@ Public Module Banco
         endereco_bd = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
+    ''' <summary>
+    ''' Answers each message box (a form of Windows Forms itself) as a user would, until the
+    ''' returned timer is stopped; the program's own dialogs are left open.
+    ''' </summary>
+    Public Function Responde_Mensagens() As Timer
+        Dim resposta As New Timer With {.Interval = 200}
+        AddHandler resposta.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms
+                                          If f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then f.Close() : Exit For
+                                      Next
+                                  End Sub
+        resposta.Start()
+        Return resposta
+    End Function
+
     Public Function Consulta(ByVal sql As String) As Object
         Using c As New SqliteConnection(Text.RegularExpressions.Regex.Match(sConnection, "Data Source=.*").Value)
             c.Open()

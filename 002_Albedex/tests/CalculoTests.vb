@@ -27,9 +27,27 @@ Public Class CalculoTests
     <Fact>
     Public Sub Metodo_populacional_da_vazao_e_potencia()
         Novo_Banco()
-        Ano_Atual = 2010
         Tx_Coleta_biogas = 0.5
         Projeto = 1
+        ' Only the closing year, then only part of the population data, are asked for again; a
+        ' landfill that opens this year has no daily flow yet.
+        Ano_Atual = 2000
+        Dim resposta As Timer = Responde_Mensagens()
+        Dim incompleto As New frmGeracao_Disposicao_RSD
+        incompleto.Show()
+        incompleto.RadioButton2.Checked = True
+        incompleto.TextBox3.Text = "2005"
+        incompleto.btnOK.PerformClick()
+        incompleto.TextBox2.Text = "2000"
+        incompleto.TextBox12.Text = "100000"
+        incompleto.btnOK.PerformClick()
+        Assert.True(incompleto.Visible)
+        incompleto.CheckBox1.Checked = True
+        incompleto.btnOK.PerformClick()
+        resposta.Stop()
+        Assert.Equal(0.0, FluxoDiarioRDS)
+
+        Ano_Atual = 2010
         ' A second run of the same data gives the same accumulated waste.
         Dim acumulado As String = Nothing
         For vez As Integer = 1 To 2
@@ -46,6 +64,7 @@ Public Class CalculoTests
         Next
         Assert.Equal(3, MetodoCalculoAterro)
         Assert.Equal(20, Interv_Producao)
+        Assert.Equal(CDbl(Matriz_Deposicao_Anual(5)) / 6 / 1000, Media_Deposicao_RS_Anual, 6)
 
         Dim metano As New frmValoresMetano
         metano.Show()
@@ -74,8 +93,9 @@ Public Class CalculoTests
         Tx_Coleta_biogas = 1
         Dim rsd As New frmGeracao_Disposicao_RSD
         rsd.Show()
-        rsd.TextBox2.Text = "2000"
-        rsd.TextBox3.Text = "2002"
+        ' "Sim" before the years asks for them and falls back to the population method.
+        Dim mensagens As Timer = Responde_Mensagens()
+        FluxoDiarioRDS = 0
         ' "Sim" opens frmFluxo as a dialog; the timer answers it as a user would.
         Dim resposta As New Timer With {.Interval = 200}
         AddHandler resposta.Tick, Sub()
@@ -89,6 +109,11 @@ Public Class CalculoTests
                                       Next
                                   End Sub
         resposta.Start()
+        rsd.RadioButton1.Checked = True
+        mensagens.Stop()
+        Assert.True(rsd.RadioButton2.Checked)
+        rsd.TextBox2.Text = "2000"
+        rsd.TextBox3.Text = "2002"
         rsd.RadioButton1.Checked = True
         Assert.True(rsd.RadioButton4.Checked)
         rsd.btnOK.PerformClick()

@@ -15,19 +15,18 @@ Public Class ContatoTests
         frm.Show()
         Assert.Equal(27, frm.cboEstado.Items.Count)
         ' Each add shows "Dados Adicionados"; the timer answers it as a user would.
-        Dim resposta As New Timer With {.Interval = 200}
-        AddHandler resposta.Tick, Sub()
-                                      For Each f As Form In Application.OpenForms
-                                          If f.Modal Then f.Close() : Exit For
-                                      Next
-                                  End Sub
-        resposta.Start()
+        Dim resposta As Timer = Responde_Mensagens()
         For Each nome As String In New String() {"Maria", "Jose"}
             frm.txtNome.Text = nome
             frm.txtCargo.Text = "Gerente"
             frm.Button4.PerformClick()
         Next
+        ' With no job title nothing is added and what was typed stays.
+        frm.txtNome.Text = "Ana"
+        frm.txtCargo.Text = ""
+        frm.Button4.PerformClick()
         resposta.Stop()
+        Assert.Equal("Ana", frm.txtNome.Text)
         frm.Button1.PerformClick()
         Assert.Equal(2, numero_Cont_ETE)
         Assert.Equal("Jose", Contato_ETE(1, 0))

@@ -15,14 +15,19 @@ Public Class EfluenteTests
         frm.CheckBox1.Checked = True
         frm.TextBox4.Text = "100"
         frm.CheckBox8.Checked = True
+        frm.TextBox2.Text = "10,5"
+        ' A source with no quantity counts as 0.
+        frm.CheckBox2.Checked = True
+        frm.CheckBox9.Checked = True
         frm.CheckBox5.Checked = True
         frm.TextBox26.Text = "1000"
         frm.CheckBox14.Checked = True
         frm.Button2.PerformClick()
-        Assert.Equal(FormatNumber(66600 / 67, 3), frm.TextBox6.Text)
+        Assert.Equal(FormatNumber(69930 / 67, 3), frm.TextBox6.Text)
+        Assert.Equal(FormatNumber(0, 3), frm.TextBox7.Text)
         Assert.Equal(FormatNumber(270000 / 67, 3), frm.TextBox22.Text)
         frm.Button1.PerformClick()
-        Assert.Equal(CDbl(FormatNumber(336600 / 67, 3)), Q_Total)
+        Assert.Equal(CDbl(FormatNumber(339930 / 67, 3)), Q_Total)
         Assert.Equal(2020, ano_inicial)
 
         Dim vazao As New frmCalcularVazaoAterro
@@ -41,6 +46,22 @@ Public Class EfluenteTests
         potencia.Show()
         Assert.Equal(Q_Total * 35.53 * 1000 / 1736640, Matriz_Pot_Aterro(11), 6)
         potencia.Close()
+
+        ' A total below one is still a total.
+        Dim pequena As New frmCalculoEfluente
+        pequena.Show()
+        pequena.TextBox43.Text = "2020"
+        pequena.TextBox44.Text = "2030"
+        pequena.RadioButton2.Checked = True
+        pequena.CheckBox1.Checked = True
+        pequena.TextBox4.Text = "1"
+        pequena.CheckBox8.Checked = True
+        pequena.TextBox2.Text = "0,1"
+        pequena.Button2.PerformClick()
+        Dim resposta As Timer = Responde_Mensagens()
+        pequena.Button1.PerformClick()
+        resposta.Stop()
+        Assert.Equal(CDbl(FormatNumber(6.66 / 67, 3)), Q_Total)
     End Sub
 
     <Fact>

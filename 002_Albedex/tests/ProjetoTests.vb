@@ -70,6 +70,7 @@ Public Class ProjetoTests
         Projeto = 1
         Area_Aterro = 100000
         Num_Cod_Projeto = 9
+        uni_Dreno = 350
         m_frm_Reaproveitamento.Show()
         Assert.Equal(50, num_dreno_usado)
         Assert.Equal(2500, Tam_Tubulacao)
@@ -80,10 +81,16 @@ Public Class ProjetoTests
         coleta.btnCalcular.PerformClick()
         coleta.Button1.PerformClick()
         Assert.Equal(15000.0, CDbl(Consulta("SELECT parcial_dreno FROM dscoleta WHERE cod = 9")))
+        Assert.Equal(300.0, CDbl(Consulta("SELECT preco_dreno FROM dscoleta WHERE cod = 9")))
         Assert.Equal(0.0, CDbl(Consulta("SELECT parcial_tubulacao FROM dscoleta WHERE cod = 9")))
         Dim gasometro As New m_frmGasometro
         gasometro.Show()
         gasometro.TextBox17.Text = "12"
+        uni_Gasometro = 1500
+        gasometro.CheckBox21.Checked = True
+        gasometro.btnCalcular.PerformClick()
+        Assert.Equal(18000.0, CUST_GASOMETRO)
+        gasometro.CheckBox21.Checked = False
         gasometro.TextBox34.Text = "350"
         gasometro.btnCalcular.PerformClick()
         gasometro.btnOK.PerformClick()

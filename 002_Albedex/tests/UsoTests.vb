@@ -35,6 +35,7 @@ Public Class UsoTests
         Projeto = 2
         Vazao_Min_ETE = 5000
         Necessidade_Int_Calor = 800
+        Necessidade_Ext_Calor = 10000
         Dim gas As New m_frmGas
         gas.Show()
         gas.CheckBox8.Checked = True
@@ -44,7 +45,27 @@ Public Class UsoTests
         gas.btnCalcular.PerformClick()
         Assert.Equal(1800, gas_usado)
         Assert.Equal(3200, sobra)
+        ' A sale no longer chosen leaves the gas to electricity.
+        gas.CheckBox9.Checked = False
+        gas.btnCalcular.PerformClick()
+        Assert.Equal(4200, sobra)
+        ' More than the plant gives is refused and cannot be confirmed.
+        gas.CheckBox7.Checked = True
+        Dim resposta As Timer = Responde_Mensagens()
+        gas.btnCalcular.PerformClick()
+        resposta.Stop()
+        Assert.False(gas.btnOK.Enabled)
+        Assert.Equal(0, Bio_gas_ext)
         gas.Hide()
+
+        ' Landfill: the peak is the largest year, the first one included.
+        Projeto = 1
+        Interv_Producao = 3
+        Matriz_Vazao_75 = New Double() {12, 6, 3, 5}
+        Dim aterro As New m_frmGas
+        aterro.Show()
+        Assert.Equal(12, Vazao_max)
+        aterro.Hide()
     End Sub
 
     ''' <summary>
