@@ -76,17 +76,15 @@ Public Class m_frmGas
             gas_venda = 0
         End If
 
-        gas_usado = int_gas + ext_gas + gas_venda
-
         'disponibilidade
         If Projeto = 1 Then
-            If gas_usado > gas_m3_ Then
+            If int_gas + ext_gas + gas_venda > gas_m3_ Then
                 MsgBox("Quantidade utilizada maior que disponível", vbInformation, "Biogás")
                 btnOK.Enabled = False
                 Exit Sub
             End If
         ElseIf Projeto = 2 Then
-            If gas_usado > Vazao_Min_ETE Then
+            If int_gas + ext_gas + gas_venda > Vazao_Min_ETE Then
                 MsgBox("Quantidade utilizada maior que disponível", vbInformation, "Biogás")
                 btnOK.Enabled = False
                 Exit Sub
@@ -94,6 +92,7 @@ Public Class m_frmGas
         End If
 
         ' Assigned only once the supply check passes, so a rejected use is not kept.
+        gas_usado = int_gas + ext_gas + gas_venda
         Bio_gas_int = int_gas
         Bio_gas_ext = ext_gas
         Bio_gas_venda = gas_venda

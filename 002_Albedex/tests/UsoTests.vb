@@ -56,6 +56,7 @@ Public Class UsoTests
         resposta.Stop()
         Assert.False(gas.btnOK.Enabled)
         Assert.Equal(0, Bio_gas_ext)
+        Assert.Equal(800, gas_usado)
         gas.Hide()
 
         ' Landfill: the peak is the largest year, the first one included.
