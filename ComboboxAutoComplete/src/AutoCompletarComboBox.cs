@@ -27,13 +27,13 @@ namespace ComboboxAutoComplete
             if (_AutoComplete)
             {
                 string text = this.Text;
-                int num = this.FindString(text);
-                if (num >= 0)
+                int index = this.FindString(text);
+                if (index >= 0)
                 {
                     // Cleared so the TextChanged raised by setting SelectedIndex is not completed
                     // again.
                     _AutoComplete = false;
-                    this.SelectedIndex = num;
+                    this.SelectedIndex = index;
 
                     _AutoComplete = true;
                     // Selects from the typed length to the end, so the filled-in part is replaced
