@@ -321,10 +321,6 @@ Module Modprobio
     Public uni_Tubulacao As Integer = 100
     Public Diametro_Dreno As Integer = 50
     Public PI_Aterro As Double = 3.14159265
-    ''' <summary>
-    ''' Carrega__Banco_Potencia_Aterro uses the literal 3.4121, not this field, so changing the
-    ''' field alone does not change the saved BTU figures.
-    ''' </summary>
     Public JS_MMBTUh As Double = 3.4121
     Public Mudanca_Dado_vermelho As Integer = 0
     Public Fracao_Metano As Integer = 100
@@ -1235,17 +1231,17 @@ Module Modprobio
             K = New OleDbParameter("@Potencia_Fornecida", OleDbType.Char)
             ' The format "0#.00" keeps at least two integer digits and two decimals, so 5.5 is
             ' stored as "05.50".
-            K.Value = Format(CDbl(Matriz_Pot_Aterro(i)), "0#.00")
+            K.Value = Format(Matriz_Pot_Aterro(i), "0#.00")
             cmd.Parameters.Add(K)
 
             Z = New OleDbParameter("@Potencia_Util", OleDbType.Char)
-            Z.Value = Format(CDbl(Matriz_Pot_Aterro(i) * Rend), "0#.00")
+            Z.Value = Format(Matriz_Pot_Aterro(i) * Rend, "0#.00")
             cmd.Parameters.Add(Z)
 
             W = New OleDbParameter("@Potencia_Btu", OleDbType.Char)
-            ' The factor 3.4121 equals JS_MMBTUh, so 100 becomes 341.21. Unlike the two figures
-            ' above, this one is not formatted.
-            W.Value = CDbl(Matriz_Pot_Aterro(i) * 3.4121)
+            ' JS_MMBTUh is 3.4121, so 100 becomes 341.21. Unlike the two figures above, this one is
+            ' not formatted.
+            W.Value = Matriz_Pot_Aterro(i) * JS_MMBTUh
             cmd.Parameters.Add(W)
             csql.Open()
             cmd.ExecuteNonQuery()

@@ -30,9 +30,9 @@ Partial Public Class frmCalcularPotenciaAterro
             ' entries.
             ReDim Matriz_Pot_Aterro(Interv_Producao)
             For i As Integer = 0 To Interv_Producao
-                ' Result is flow times 35.53 divided by 3.1536e7, then times 1e6. For example, a
-                ' flow of 1000 gives about 1126.6.
-                Matriz_Pot_Aterro(i) = ((Matriz_Vazao_75(i) * 35.53) / (3.1536 * (10 ^ 7))) * (10 ^ 6)
+                ' Result is flow times the heating value divided by the seconds in a year, then
+                ' times 1e6. For example, a flow of 1000 gives about 1126.6.
+                Matriz_Pot_Aterro(i) = ((Matriz_Vazao_75(i) * poder_calorifico) / Seg_Ano) * (10 ^ 6)
             Next
             PlotarGrafico()
 
@@ -46,7 +46,7 @@ Partial Public Class frmCalcularPotenciaAterro
             For i As Integer = 0 To numdados - 1
                 ' Every element gets the same value because only the minimum flow is used. For
                 ' example, Vazao_Min_ETE = 100 gives 3,553,000 / 1,736,640 ≈ 2.05 kW.
-                Matriz_Pot_Aterro(i) = (Vazao_Min_ETE * 35.53) * (10 ^ 3) / (1.73664 * (10 ^ 6))
+                Matriz_Pot_Aterro(i) = (Vazao_Min_ETE * poder_calorifico) * (10 ^ 3) / (1.73664 * (10 ^ 6))
             Next
 
             PlotarGrafico_ETE()

@@ -859,8 +859,8 @@ Partial Public Class frmCalculoEfluente
         If CheckBox23.Checked = True Then
             ' Checking overwrites whatever the user typed. Unchecking clears these three fields
             ' even if they were edited afterwards.
-            TextBox82.Text = 0.67
-            TextBox78.Text = 0.25
+            TextBox82.Text = densidade_metano
+            TextBox78.Text = Conversao_DBO_Metano
             TextBox83.Text = 65
         ElseIf CheckBox23.Checked = False Then
             TextBox82.Text = ""

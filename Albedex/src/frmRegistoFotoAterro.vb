@@ -21,7 +21,7 @@ Public Class frmRegistoFotoAterro
 	Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Turns the step label on the parent form green (RGB 142, 199, 32) to mark the photo step
         ' as done. Cancel skips this.
-        m_frm_Aterro.lblRegistroFoto.BackColor = System.Drawing.Color.FromArgb(CType(142, Byte), CType(199, Byte), CType(32, Byte))
+        m_frm_Aterro.lblRegistroFoto.BackColor = Color.FromArgb(142, 199, 32)
 		Me.Close()
 	End Sub
 

@@ -129,7 +129,7 @@ Public Class frmValoresVazao
             Dim r As dsVazao.VazaoRow = CType(DsVazao1.Vazao.NewRow, dsVazao.VazaoRow)
             r.Ano = I + Ano_Inicial_Deposicao
             ' The "0#.00" format pads to at least two integer digits: 5.3 becomes "05.30".
-            r._Vazão__10__m__ano_ = Format(Val(Matriz_Final(I)), "0#.00")
+            r._Vazão__10__m__ano_ = Format(Matriz_Final(I), "0#.00")
             DsVazao1.Vazao.Rows.Add(r)
         Next
         With DataGrid1

@@ -3,7 +3,7 @@ Public Class m_frmGas
     ''' <summary>
     ''' Set only in Load when Projeto = 1, and read only by the Projeto = 1 branches.
     ''' </summary>
-    Private gas_m3_ As Integer
+    Private gas_m3 As Integer
 
     Private Sub m_frmGas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Ano_Max_Vazao As Integer
@@ -15,7 +15,7 @@ Public Class m_frmGas
                 If j = 0 OrElse Matriz_Vazao_75(j) > Vazao_max Then Vazao_max = Matriz_Vazao_75(j) : Ano_Max_Vazao = j + Ano_Inicial_Deposicao
             Next
             'Potência elétrica disponível
-            P_max = ((Vazao_max * 35.53) / 31536000) * 1000000
+            P_max = ((Vazao_max * poder_calorifico) / Seg_Ano) * 1000000
             Label6.Text = Format(Vazao_max, "#.00") & " 10³ m³ CH4/ano "
             Label10.Text = Format(P_max, "#.00") & " kW "
             Label11.Text = "Ocorre no ano " & FormatNumber(Ano_Max_Vazao & " ", 0)
@@ -27,15 +27,15 @@ Public Class m_frmGas
 
             ' Turns 10³ m³/year into m³/month, rounded to a whole number by the Integer field. For
             ' example, 120 gives 10000.
-            gas_m3_ = Vazao_max * 1000 / 12
+            gas_m3 = Vazao_max * 1000 / 12
 
-            Label32.Text = "Total (m³ CH4/mês) " & FormatNumber(gas_m3_, 0)
+            Label32.Text = "Total (m³ CH4/mês) " & FormatNumber(gas_m3, 0)
             gas_disponivel = Vazao_max * 1000 / 12
         ElseIf Projeto = 2 Then
             nec_int_calor = Necessidade_Int_Calor
             nec_ext_calor = Necessidade_Ext_Calor
             'Potência elétrica disponível
-            P_max = Val(((Vazao_Min_ETE * 35.53) * 1000) / 1736640)
+            P_max = ((Vazao_Min_ETE * poder_calorifico) * 1000) / 1736640
 
             Label6.Text = Format(Vazao_Min_ETE, "#.00") & " m³ CH4/mês "
             Label10.Text = Format(P_max, "#.00") & " kW "
@@ -78,7 +78,7 @@ Public Class m_frmGas
 
         'disponibilidade
         If Projeto = 1 Then
-            If int_gas + ext_gas + gas_venda > gas_m3_ Then
+            If int_gas + ext_gas + gas_venda > gas_m3 Then
                 MsgBox("Quantidade utilizada maior que disponível", vbInformation, "Biogás")
                 btnOK.Enabled = False
                 Exit Sub
@@ -99,7 +99,7 @@ Public Class m_frmGas
 
         'Em mês
         If Projeto = 1 Then
-            sobra = gas_m3_ - (int_gas + ext_gas + gas_venda)
+            sobra = gas_m3 - (int_gas + ext_gas + gas_venda)
 
             lblGas_Usado.Text = "Gás utilizado (m³ CH4/mês) " & FormatNumber(gas_usado, 0)
             lblSobra.Text = "Gás disponível para uso elétrico (m³ CH4/mês) " & FormatNumber(sobra, 0)
@@ -114,7 +114,7 @@ Public Class m_frmGas
         ElseIf Projeto = 2 Then
             sobra = Vazao_Min_ETE - (int_gas + ext_gas + gas_venda)
             lblSobra.Text = FormatNumber(sobra, 0)
-            conversao = sobra * 35.53 * 1000 / 1736640
+            conversao = sobra * poder_calorifico * 1000 / 1736640
             lblGas_Usado.Text = "Gás utilizado (m³ CH4/mês) " & FormatNumber(gas_usado, 0)
             lblSobra.Text = "Gás disponível para uso elétrico (m³ CH4/mês) " & FormatNumber(sobra, 0)
         End If

@@ -110,8 +110,8 @@ Public Class m_frmGasometro
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Call SaveDsGasometro()
         ' Green marks the gas holder item as done on the parent screen.
-        m_frm_Reaproveitamento.Label5.BackColor = Color.FromArgb((142), (199), (32))
-        m_frm_Reaproveitamento.Label7.BackColor = Color.FromArgb((142), (199), (32))
+        m_frm_Reaproveitamento.Label5.BackColor = Color.FromArgb(142, 199, 32)
+        m_frm_Reaproveitamento.Label7.BackColor = Color.FromArgb(142, 199, 32)
         Me.Close()
 
     End Sub
