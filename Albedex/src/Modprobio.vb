@@ -286,7 +286,7 @@ Module Modprobio
 
     Public frm_Isencao As New frmIsencao()
 
-    Public Mull As Integer = 0
+    Public Projeto_Gravado As Integer = 0
 
     Public frm_Principal As New frmPrincipal
     Public m_frm_Utilizacao As New m_frmUtilizacao

@@ -59,9 +59,9 @@ Public Class frmContatoAterro
         ' municipality query filters by state code rather than by abbreviation.
         Dim Estado As Integer = CInt(CStr(cboEstado.SelectedValue))
         Dim ds As New DataSet
-        Dim sConnString As New System.Data.OleDb.OleDbConnection(sConnection)
+        Dim conex As New System.Data.OleDb.OleDbConnection(sConnection)
         ' Estado is an Integer, so only digits are joined into the SQL text.
-        Dim dap As New System.Data.OleDb.OleDbDataAdapter("SELECT distinct(Nome_Municipio) FROM Municipios where Codigo_UF=" & Estado & "", sConnString)
+        Dim dap As New System.Data.OleDb.OleDbDataAdapter("SELECT distinct(Nome_Municipio) FROM Municipios where Codigo_UF=" & Estado & "", conex)
         Try
             ' Fill opens and closes the connection itself when it is closed.
             dap.Fill(ds, "Municipios")

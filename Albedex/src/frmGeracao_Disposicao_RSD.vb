@@ -1,7 +1,7 @@
 Public Class frmGeracao_Disposicao_RSD
     Inherits System.Windows.Forms.Form
     Dim numdados1 As Integer
-    Dim coversao_ano As Integer
+    Dim conversao_ano As Integer
     Dim fluxo As Double
     Dim tbAterro As New DataTable()
     Dim rowNewAterro As DataRow
@@ -228,7 +228,7 @@ Public Class frmGeracao_Disposicao_RSD
         For i As Integer = Modprobio.Ano_Inicial_Deposicao To Modprobio.Ano_Dados_Conhecidos
             numdados1 += 1
         Next i
-        coversao_ano = Modprobio.Estimativa_RSD * 365
+        conversao_ano = Modprobio.Estimativa_RSD * 365
 
         For i As Integer = Modprobio.Ano_Dados_Conhecidos + 1 To Modprobio.Ano_Final_de_Deposicao
             numdados1 += 1
@@ -277,8 +277,8 @@ Public Class frmGeracao_Disposicao_RSD
         dsAterro.Tables(0).Rows.Clear()
         Valores_ano()
 
-        Dim var As Integer = Modprobio.Ano_Final_de_Deposicao - Modprobio.Ano_Inicial_Deposicao
-        For cont1 As Integer = 0 To var
+        Dim anos As Integer = Modprobio.Ano_Final_de_Deposicao - Modprobio.Ano_Inicial_Deposicao
+        For cont1 As Integer = 0 To anos
             Dim tonelAnoFluxo As Integer = Modprobio.Ano_Inicial_Deposicao + cont1 - Modprobio.Ano_Atual
             Modprobio.tonel = Modprobio.FluxoDiarioRDS * 365
 

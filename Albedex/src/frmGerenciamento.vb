@@ -1,6 +1,5 @@
 Public Class frmGerenciamento
     Inherits System.Windows.Forms.Form
-    Dim ot As Integer
 
     Public Sub New()
         MyBase.New()

@@ -15,7 +15,7 @@ Public Class frmPrincipal
     End Sub
 
     Private Sub Abre_Indice()
-        Mull = 0
+        Projeto_Gravado = 0
         Dim frm As New m_frmIndice
         frm.Show()
         Me.Visible = False

@@ -58,9 +58,9 @@ Public Class m_frmColeta
     End Sub
 
     Private Sub function_Custo_DRENO() 'Function of Cost dreno
-        Dim preco_unitario1 As Integer
+        Dim quantidade As Integer
         Dim preco_unitario As Integer
-        preco_unitario1 = num_dreno_usado
+        quantidade = num_dreno_usado
         ' An empty price box counts as 0, so that part's cost is 0.
         If TextBox4.Text = "" Then
             preco_unitario = 0
@@ -70,17 +70,17 @@ Public Class m_frmColeta
         End If
 
         ' Whole-number arithmetic. For example, 12 drains at 350 per unit gives 4200.
-        CUST_DRENOS = preco_unitario1 * preco_unitario
+        CUST_DRENOS = quantidade * preco_unitario
 
         txtDreno.Text = FormatNumber(CUST_DRENOS, 0)
     End Sub
     Private Sub function_Custo_TUBULACAO() 'Function of Cost TUBULACAO
 
-        Dim preco_unitario1 As Integer
+        Dim quantidade As Integer
         Dim preco_unitario As Integer
         ' Held as an Integer here, so a fractional length is rounded to whole metres before
         ' multiplying.
-        preco_unitario1 = Tam_Tubulacao
+        quantidade = Tam_Tubulacao
         If TextBox8.Text = "" Then
             preco_unitario = 0
 
@@ -88,7 +88,7 @@ Public Class m_frmColeta
             preco_unitario = CType(TextBox8.Text, Integer)
         End If
 
-        CUST_TUBULACAO = preco_unitario1 * preco_unitario
+        CUST_TUBULACAO = quantidade * preco_unitario
 
         txtTubulacao.Text = FormatNumber(CUST_TUBULACAO, 0)
     End Sub

@@ -3,9 +3,9 @@ Imports System.ComponentModel
 Public Class m_frmGravar
     Inherits System.Windows.Forms.Form
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Mull 0 means the project data is not yet loaded and written; any value other than 0 or 1
-        ' makes this click do nothing.
-        If Mull = 0 Then
+        ' Projeto_Gravado 0 means the project data is not yet loaded and written; any value other
+        ' than 0 or 1 makes this click do nothing.
+        If Projeto_Gravado = 0 Then
             carrega_banco_Contato()
             carrega_banco_Registro_Fotografico()
             Carrega__Banco_Vazao_Aterro()
@@ -14,13 +14,13 @@ Public Class m_frmGravar
             Grava_Carbono()
             Grava_Grafico_Analise()
             Grava_Resumo()
-            ' Set only after every step returns, so a step that throws leaves Mull at 0 and the
-            ' next click repeats them all.
-            Mull = 1
+            ' Set only after every step returns, so a step that throws leaves Projeto_Gravado at 0
+            ' and the next click repeats them all.
+            Projeto_Gravado = 1
             Dim frmR As New frmRelatorioAterro
             frmR.ShowDialog()
             frmR.Dispose()
-        ElseIf Mull = 1 Then
+        ElseIf Projeto_Gravado = 1 Then
             Dim frmR As New frmRelatorioAterro
             frmR.ShowDialog()
             frmR.Dispose()
@@ -42,8 +42,8 @@ Public Class m_frmGravar
         End
     End Sub
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If Mull <> 1 Then
-            If Mull = 0 Then
+        If Projeto_Gravado <> 1 Then
+            If Projeto_Gravado = 0 Then
                 carrega_banco_Contato()
                 carrega_banco_Registro_Fotografico()
                 Carrega__Banco_Vazao_Aterro()
@@ -53,7 +53,7 @@ Public Class m_frmGravar
                 Grava_Grafico_Analise()
                 Grava_Resumo()
                 Me.Visible = False
-                Mull = 1
+                Projeto_Gravado = 1
             End If
         End If
         ' Hide rather than Close, so the Closing handler does not also open frmPrincipal.
