@@ -418,9 +418,7 @@ Module Modprobio
         ReDim Matriz_Exponencial(Interv_Producao)
         Dim k As Integer
         For k = 0 To Interv_Producao
-            Dim y As Double
-            y = 2.71828182845905 ^ (-Cons_Media_Deposicao_RS_Anual * k)
-            Matriz_Exponencial(k) = y
+            Matriz_Exponencial(k) = 2.71828182845905 ^ (-Cons_Media_Deposicao_RS_Anual * k)
         Next k
     End Sub
 
@@ -696,7 +694,6 @@ Module Modprobio
     Public Sub Carrega_Matriz_Final2()
         Dim Ano_Deposicao As Double
         Dim Ano_Atual As Double
-        Dim Num_Zero As Integer = 1
         Dim Inv_ano As Double
         Dim i As Double
 
@@ -740,13 +737,7 @@ Module Modprobio
     ''' empty and an empty byte array is stored.
     ''' </summary>
     Public Function Carrega_BD_Projeto() As Boolean
-        Dim arr() As String = Split(frm_LocalizacaoAterro.TextBox2.Text, "\")
-        System.Array.Reverse(arr)
-
-        Dim arr_2() As String = Split(frm_LocalizacaoAterro.TextBox1.Text, "\")
-        System.Array.Reverse(arr_2)
-
-        Dim GetFileSize(), GetFileSize2() As Byte
+        Dim Pic_Unidade(), Pic_Municipio() As Byte
         Dim stream As New IO.MemoryStream
         ' imagem2 goes with PictureBox2 and the Foto_Unidade and Pic_Unidade columns; imagem1 goes
         ' with PictureBox1 and the municipality columns. A non-empty name with no image in its box
@@ -755,7 +746,7 @@ Module Modprobio
             frm_LocalizacaoAterro.PictureBox2.Image.Save(stream, frm_LocalizacaoAterro.PictureBox2.Image.RawFormat)
         End If
 
-        GetFileSize = stream.ToArray()
+        Pic_Unidade = stream.ToArray()
 
         stream.Close()
 
@@ -764,7 +755,7 @@ Module Modprobio
             frm_LocalizacaoAterro.PictureBox1.Image.Save(stream2, frm_LocalizacaoAterro.PictureBox1.Image.RawFormat)
         End If
 
-        GetFileSize2 = stream2.ToArray()
+        Pic_Municipio = stream2.ToArray()
 
         stream2.Close()
 
@@ -798,13 +789,13 @@ Module Modprobio
             Foto_Unidade.Value = imagem2
             cmd.Parameters.Add(Foto_Unidade)
 
-            cmd.Parameters.Add(New OleDb.OleDbParameter("@Pic_Unidade", OleDb.OleDbType.Binary)).Value = GetFileSize
+            cmd.Parameters.Add(New OleDb.OleDbParameter("@Pic_Unidade", OleDb.OleDbType.Binary)).Value = Pic_Unidade
 
             Dim Foto_Municipio As New OleDb.OleDbParameter("@Foto_Municipio", OleDb.OleDbType.Char)
             Foto_Municipio.Value = imagem1
             cmd.Parameters.Add(Foto_Municipio)
 
-            cmd.Parameters.Add(New OleDb.OleDbParameter("@Pic_Municipio", OleDb.OleDbType.Binary)).Value = GetFileSize2
+            cmd.Parameters.Add(New OleDb.OleDbParameter("@Pic_Municipio", OleDb.OleDbType.Binary)).Value = Pic_Municipio
 
             Dim Area As New OleDb.OleDbParameter("@Area", OleDb.OleDbType.Numeric)
             Area.Value = Area_Aterro
@@ -948,7 +939,6 @@ Module Modprobio
     Public Sub carrega_banco_Registro_Fotografico()
         'carregando o banco de dados da Foto_ETE
         Dim i As Integer
-        Dim GetFileString As String
 
         Dim cmd As OleDb.OleDbCommand
         Dim A As OleDb.OleDbParameter
@@ -957,7 +947,6 @@ Module Modprobio
         Dim strSQL As String
         Dim csql As OleDb.OleDbConnection
         For i = 0 To num_fot_ete - 1 Step 1
-            GetFileString = Matriz_Foto_ETE(i, 0)
             strSQL = "INSERT INTO Foto(" & _
                     "Codigo_Unid,Foto,Legenda) VALUES (@Codigo_Unid,@Foto,@Legenda)"
 
